@@ -4,6 +4,52 @@ Option Explicit On
 Partial Public Class DocXDataSet
     Inherits Global.System.Data.DataSet
     
+    Public Delegate Sub BusinessInformationRowChangeEventHandler(ByVal sender As Object, ByVal e As BusinessInformationRowChangeEvent)
+    
+    Public Delegate Sub CityRowChangeEventHandler(ByVal sender As Object, ByVal e As CityRowChangeEvent)
+    
+    Public Delegate Sub ContactsRowChangeEventHandler(ByVal sender As Object, ByVal e As ContactsRowChangeEvent)
+    
+    Public Delegate Sub CountryRowChangeEventHandler(ByVal sender As Object, ByVal e As CountryRowChangeEvent)
+    
+    Public Delegate Sub DistrictRowChangeEventHandler(ByVal sender As Object, ByVal e As DistrictRowChangeEvent)
+    
+    Public Delegate Sub EnquiryRowChangeEventHandler(ByVal sender As Object, ByVal e As EnquiryRowChangeEvent)
+    
+    Public Delegate Sub HeadGroupRowChangeEventHandler(ByVal sender As Object, ByVal e As HeadGroupRowChangeEvent)
+    
+    Public Delegate Sub InwardRegisterRowChangeEventHandler(ByVal sender As Object, ByVal e As InwardRegisterRowChangeEvent)
+    
+    Public Delegate Sub InwardReportviewRowChangeEventHandler(ByVal sender As Object, ByVal e As InwardReportviewRowChangeEvent)
+    
+    Public Delegate Sub LoginRowChangeEventHandler(ByVal sender As Object, ByVal e As LoginRowChangeEvent)
+    
+    Public Delegate Sub MinistryRowChangeEventHandler(ByVal sender As Object, ByVal e As MinistryRowChangeEvent)
+    
+    Public Delegate Sub OfficeRowChangeEventHandler(ByVal sender As Object, ByVal e As OfficeRowChangeEvent)
+    
+    Public Delegate Sub OfficeMinistryviewRowChangeEventHandler(ByVal sender As Object, ByVal e As OfficeMinistryviewRowChangeEvent)
+    
+    Public Delegate Sub OutwardRegisterRowChangeEventHandler(ByVal sender As Object, ByVal e As OutwardRegisterRowChangeEvent)
+    
+    Public Delegate Sub OutwardReportRowChangeEventHandler(ByVal sender As Object, ByVal e As OutwardReportRowChangeEvent)
+    
+    Public Delegate Sub PostMediumRowChangeEventHandler(ByVal sender As Object, ByVal e As PostMediumRowChangeEvent)
+    
+    Public Delegate Sub PostTypeRowChangeEventHandler(ByVal sender As Object, ByVal e As PostTypeRowChangeEvent)
+    
+    Public Delegate Sub SettingARowChangeEventHandler(ByVal sender As Object, ByVal e As SettingARowChangeEvent)
+    
+    Public Delegate Sub StateRowChangeEventHandler(ByVal sender As Object, ByVal e As StateRowChangeEvent)
+    
+    Public Delegate Sub StatesRowChangeEventHandler(ByVal sender As Object, ByVal e As StatesRowChangeEvent)
+    
+    Public Delegate Sub TahsilRowChangeEventHandler(ByVal sender As Object, ByVal e As TahsilRowChangeEvent)
+    
+    Public Delegate Sub locationRowChangeEventHandler(ByVal sender As Object, ByVal e As locationRowChangeEvent)
+    
+    Public Delegate Sub visitbookRowChangeEventHandler(ByVal sender As Object, ByVal e As visitbookRowChangeEvent)
+    
     Partial Public Class BusinessInformationRow
         Inherits Global.System.Data.DataRow
         
@@ -1125,6 +1171,171 @@ Partial Public Class DocXDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property Row() As StateRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+    
+    '''<summary>
+    '''Row event argument class
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Public Class DistrictRowChangeEvent
+        Inherits Global.System.EventArgs
+        
+        Private eventRow As DistrictRow
+        
+        Private eventAction As Global.System.Data.DataRowAction
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New(ByVal row As DistrictRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Row() As DistrictRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+    
+    '''<summary>
+    '''Row event argument class
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Public Class TahsilRowChangeEvent
+        Inherits Global.System.EventArgs
+        
+        Private eventRow As TahsilRow
+        
+        Private eventAction As Global.System.Data.DataRowAction
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New(ByVal row As TahsilRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Row() As TahsilRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+    
+    '''<summary>
+    '''Row event argument class
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Public Class locationRowChangeEvent
+        Inherits Global.System.EventArgs
+        
+        Private eventRow As locationRow
+        
+        Private eventAction As Global.System.Data.DataRowAction
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New(ByVal row As locationRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Row() As locationRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+    
+    '''<summary>
+    '''Row event argument class
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Public Class SettingARowChangeEvent
+        Inherits Global.System.EventArgs
+        
+        Private eventRow As SettingARow
+        
+        Private eventAction As Global.System.Data.DataRowAction
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New(ByVal row As SettingARow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Row() As SettingARow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+    
+    '''<summary>
+    '''Row event argument class
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Public Class BusinessInformationRowChangeEvent
+        Inherits Global.System.EventArgs
+        
+        Private eventRow As BusinessInformationRow
+        
+        Private eventAction As Global.System.Data.DataRowAction
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New(ByVal row As BusinessInformationRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property Row() As BusinessInformationRow
             Get
                 Return Me.eventRow
             End Get

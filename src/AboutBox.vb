@@ -1,0 +1,3 @@
+Public Class AboutBox
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,3 @@
+Public Class Advancesearch
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,3 @@
+Public Class BusinessInfos
+    Inherits System.Windows.Forms.Form
+End Class

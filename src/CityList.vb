@@ -1,0 +1,3 @@
+Public Class CityList
+    Inherits System.Windows.Forms.Form
+End Class

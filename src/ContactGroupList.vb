@@ -1,0 +1,3 @@
+Public Class ContactGroupList
+    Inherits System.Windows.Forms.Form
+End Class

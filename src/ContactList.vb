@@ -1,0 +1,3 @@
+Public Class ContactList
+    Inherits System.Windows.Forms.Form
+End Class

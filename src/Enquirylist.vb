@@ -1,0 +1,3 @@
+Public Class Enquirylist
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,3 @@
+Public Class MinistryList
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,3 @@
+Public Class PostMediums
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,3 @@
+Public Class PostTypes
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,3 @@
+Public Class Progress
+    Inherits System.Windows.Forms.Form
+End Class

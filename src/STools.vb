@@ -1,0 +1,3 @@
+Public Class STools
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,3 @@
+Public Class StateList
+    Inherits System.Windows.Forms.Form
+End Class

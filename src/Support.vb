@@ -1,0 +1,3 @@
+Public Class Support
+    Inherits System.Windows.Forms.Form
+End Class

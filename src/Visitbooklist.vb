@@ -1,0 +1,3 @@
+Public Class Visitbooklist
+    Inherits System.Windows.Forms.Form
+End Class

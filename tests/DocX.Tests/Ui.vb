@@ -1,0 +1,90 @@
+Imports System.Collections.Concurrent
+Imports System.Threading
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Runs every test body on one UI thread, since the program's forms are default instances that
+''' belong to the thread that made them, and answers the modal windows the program opens: message
+''' boxes are recorded in Messages and answered with Reply; other dialogs go to the handlers given to
+''' WhenModal, in order.
+''' </summary>
+Public Module Ui
+    Private ReadOnly Work As New BlockingCollection(Of Action)
+    Private UiThread As Thread
+    Private ReadOnly Handlers As New Queue(Of Action(Of Form))
+    Private ReadOnly Handled As New HashSet(Of Form)
+    Private WithEvents Watch As Timer
+
+    Public ReadOnly Messages As New List(Of String)
+    Public Reply As DialogResult = DialogResult.Yes
+
+    ''' <summary>The program's own default form instances (My.Forms).</summary>
+    Public ReadOnly Property Forms() As Global.DocX.My.MyProject.MyForms
+        Get
+            Return Global.DocX.My.MyProject.Forms
+        End Get
+    End Property
+
+    Public Sub Run(ByVal body As Action)
+        If UiThread Is Nothing Then
+            UiThread = New Thread(Sub()
+                                      Watch = New Timer With {.Interval = 50}
+                                      Watch.Start()
+                                      For Each item In Work.GetConsumingEnumerable()
+                                          item()
+                                      Next
+                                  End Sub)
+            UiThread.SetApartmentState(ApartmentState.STA)
+            UiThread.IsBackground = True
+            UiThread.Start()
+        End If
+        Dim failure As Exception = Nothing
+        Using done As New ManualResetEventSlim
+            Work.Add(Sub()
+                         Messages.Clear()
+                         Handlers.Clear()
+                         Reply = DialogResult.Yes
+                         Try
+                             body()
+                             Application.DoEvents()
+                         Catch ex As Exception
+                             failure = ex
+                         Finally
+                             done.Set()
+                         End Try
+                     End Sub)
+            done.Wait()
+        End Using
+        If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
+    End Sub
+
+    ''' <summary>The next modal dialog that opens is handed to handler, which should close it.</summary>
+    Public Sub WhenModal(ByVal handler As Action(Of Form))
+        Handlers.Enqueue(handler)
+    End Sub
+
+    ''' <summary>Logs in with the seeded password when the main window isn't open yet.</summary>
+    Public Function MainWindow() As Global.DocX.MDIParent1
+        If Not Forms.MDIParent1.Visible Then
+            Forms.Login.Show()
+            Forms.Login.passtxt.Text = "docx"
+            Forms.Login.OK.PerformClick()
+        End If
+        Return Forms.MDIParent1
+    End Function
+
+    Private Sub Watch_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Watch.Tick
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If Handled.Contains(f) OrElse Not f.Visible Then Continue For
+            If f.GetType().Name = "MessageBoxForm" Then
+                Handled.Add(f)
+                Messages.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
+                f.DialogResult = Reply
+            ElseIf f.Modal AndAlso Handlers.Count > 0 Then
+                Handled.Add(f)
+                Handlers.Dequeue()(f)
+            End If
+        Next
+    End Sub
+End Module

@@ -15,6 +15,7 @@ Public Module Ui
     Private ReadOnly Handlers As New Queue(Of Action(Of Form))
     Private ReadOnly Handled As New HashSet(Of Form)
     Private WithEvents Watch As Timer
+    Private HandlerFailure As Exception
 
     Public ReadOnly Messages As New List(Of String)
     Public Reply As DialogResult = DialogResult.Yes
@@ -46,8 +47,10 @@ Public Module Ui
                          Handlers.Clear()
                          Reply = DialogResult.Yes
                          Try
+                             HandlerFailure = Nothing
                              body()
                              Application.DoEvents()
+                             If HandlerFailure IsNot Nothing Then Throw HandlerFailure
                          Catch ex As Exception
                              failure = ex
                          Finally
@@ -75,6 +78,8 @@ Public Module Ui
     End Function
 
     Private Sub Watch_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Watch.Tick
+        ' A closed dialog is only hidden, and its default instance opens again next time.
+        Handled.RemoveWhere(Function(x) Not x.Visible)
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If Handled.Contains(f) OrElse Not f.Visible Then Continue For
             If f.GetType().Name = "MessageBoxForm" Then
@@ -83,7 +88,12 @@ Public Module Ui
                 f.DialogResult = Reply
             ElseIf f.Modal AndAlso Handlers.Count > 0 Then
                 Handled.Add(f)
-                Handlers.Dequeue()(f)
+                Try
+                    Handlers.Dequeue()(f)
+                Catch ex As Exception
+                    HandlerFailure = ex
+                    f.Close()
+                End Try
             End If
         Next
     End Sub

@@ -1,3 +1,37 @@
 Public Class STools
-    Inherits System.Windows.Forms.Form
+
+    Dim GAtr As New GlobAttributes
+    Private Sub STools_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.CityTableAdapter.Fill(Me.DocXDataSet.City)
+        Me.StatesTableAdapter.Fill(Me.DocXDataSet.States)
+        Me.CountryTableAdapter.Fill(Me.DocXDataSet.Country)
+        Me.MinistryTableAdapter.Fill(Me.DocXDataSet.Ministry)
+        Me.SettingATableAdapter.Fill(Me.DocXDataSet.SettingA)
+
+        If GAtr.FrmStatus = 1 Then
+            ' Row 1 holds the defaults; items 1 to 4 are country, state, city and ministry.
+            Dim ROW As DataRow = DocXDataSet.SettingA.Rows.Find(1)
+            ' Parent first: each combo lists only children of the row above it.
+            statecombo.SelectedValue = ROW(1)
+            districtcombo.SelectedValue = ROW(2)
+            villagecombo.SelectedValue = ROW(3)
+            Dcombo.SelectedValue = ROW(4)
+        End If
+    End Sub
+
+    Private Sub closebtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles closebtn.Click
+        Me.Close()
+    End Sub
+
+    Private Sub savebtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles savebtn.Click
+        If GAtr.FrmStatus = 1 Then
+            SettingATableAdapter.Update(CInt(statecombo.SelectedValue), CInt(districtcombo.SelectedValue), CInt(villagecombo.SelectedValue), CInt(Dcombo.SelectedValue), 1, 1)
+            ' New letters and offices take their defaults from GlobAttributes.
+            GAtr.Country = statecombo.SelectedValue
+            GAtr.State = districtcombo.SelectedValue
+            GAtr.City = villagecombo.SelectedValue
+            GAtr.Ministry = Dcombo.SelectedValue
+            MsgBox("Record Updated")
+        End If
+    End Sub
 End Class

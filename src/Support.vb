@@ -1,3 +1,6 @@
 Public Class Support
-    Inherits System.Windows.Forms.Form
+
+    Private Sub closebtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles closebtn.Click
+        Me.Close()
+    End Sub
 End Class

@@ -47,7 +47,7 @@ Public Class Parent
             Try
                 Select Case pDatabase
                     Case DocX.DB.PEDUC
-                        connection = New SqlConnection("Persist Security Info=False; Data Source='dbserver.example'; Initial Catalog=PEDUC; Integrated Security=SSPI;")
+                        connection = New SqlConnection(My.Settings.PEDUCConnectionString)
                     Case DocX.DB.PISMII
 
                     Case DocX.DB.SGDIS

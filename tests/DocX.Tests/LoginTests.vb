@@ -45,7 +45,7 @@ Public Class LoginTests
     Public Sub MainWindowLoadReadsTheDefaultsOfSettingA()
         Ui.Run(Sub()
                    Dim GAtr As New GlobAttributes
-                   Dim saved = {GAtr.Country, GAtr.State, GAtr.City, GAtr.Ministry}
+                   Dim saved As Integer() = {GAtr.Country, GAtr.State, GAtr.City, GAtr.Ministry}
                    Using cn As New SqlConnection(Global.DocX.My.MySettings.Default.DocXConnectionString)
                        cn.Open()
                        Dim setTo = Sub(v As Integer())

@@ -6,7 +6,7 @@ Public Class ClsFunctions
         ' loads.
         ReportView.sSelect = sSelect
         Dim _ReportView As ReportView = New ReportView()
-        _ReportView.MdiParent = MDIParent1
+        _ReportView.TopLevel = False
         MDIParent1.SplitContainer1.Panel2.Controls.Add(_ReportView)
         _ReportView.Show()
 

@@ -12,9 +12,9 @@ Public Class MDIParent1
         ' Closing the default instance first means the next reference creates a new form, so each
         ' click shows a newly built list instead of the one shown before.
         CountryList.Close()
-        ' Setting MdiParent makes the form non-top-level. Without it, the Controls.Add below
+        ' Setting TopLevel to False makes the form a child control. Without it, the Controls.Add below
         ' throws, because a top-level form cannot be added to a panel.
-        CountryList.MdiParent = Me
+        CountryList.TopLevel = False
         ' Hosting the child in Panel2 puts it over the dashboard links, to the right of the
         ' calendar pane.
         SplitContainer1.Panel2.Controls.Add(CountryList)
@@ -24,7 +24,7 @@ Public Class MDIParent1
     'State Click
     Private Sub State_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles State.Click
         StateList.Close()
-        StateList.MdiParent = Me
+        StateList.TopLevel = False
         SplitContainer1.Panel2.Controls.Add(StateList)
         StateList.Show()
     End Sub
@@ -32,7 +32,7 @@ Public Class MDIParent1
     'City Click
     Private Sub City_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles City.Click
         CityList.Close()
-        CityList.MdiParent = Me
+        CityList.TopLevel = False
         SplitContainer1.Panel2.Controls.Add(CityList)
         CityList.Show()
     End Sub
@@ -40,7 +40,7 @@ Public Class MDIParent1
     'OfficeGroup Click
     Private Sub OfficeGroup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OfficeGroup.Click
         OfficeList.Close()
-        OfficeList.MdiParent = Me
+        OfficeList.TopLevel = False
         SplitContainer1.Panel2.Controls.Add(OfficeList)
         OfficeList.Show()
     End Sub
@@ -74,7 +74,7 @@ Public Class MDIParent1
     'Inward Click
     Private Sub InwardReg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InwardReg.Click
         InwardList.Close()
-        InwardList.MdiParent = Me
+        InwardList.TopLevel = False
         SplitContainer1.Panel2.Controls.Add(InwardList)
         InwardList.Show()
     End Sub
@@ -94,7 +94,7 @@ Public Class MDIParent1
     'Ministry Click
     Private Sub Ministry_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ministry.Click
         MinistryList.Close()
-        MinistryList.MdiParent = Me
+        MinistryList.TopLevel = False
         SplitContainer1.Panel2.Controls.Add(MinistryList)
         MinistryList.Show()
     End Sub
@@ -102,7 +102,7 @@ Public Class MDIParent1
     'ContactGroups Click
     Private Sub ContactGroups_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ContactGroups.Click
         ContactGroupList.Close()
-        ContactGroupList.MdiParent = Me
+        ContactGroupList.TopLevel = False
         SplitContainer1.Panel2.Controls.Add(ContactGroupList)
         ContactGroupList.Show()
     End Sub
@@ -110,7 +110,7 @@ Public Class MDIParent1
     'Contacts Click
     Private Sub Contacts_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Contacts.Click
         ContactList.Close()
-        ContactList.MdiParent = Me
+        ContactList.TopLevel = False
         SplitContainer1.Panel2.Controls.Add(ContactList)
         ContactList.Show()
     End Sub
@@ -118,7 +118,7 @@ Public Class MDIParent1
     'Outward Reg Click
     Private Sub OutwardReg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OutwardReg.Click
         OutwardList.Close()
-        OutwardList.MdiParent = Me
+        OutwardList.TopLevel = False
         SplitContainer1.Panel2.Controls.Add(OutwardList)
         OutwardList.Show()
     End Sub
@@ -171,7 +171,7 @@ Public Class MDIParent1
     'Inquiry Click
     Private Sub चकशToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EnquiryToolStripMenuItem.Click
         Enquirylist.Close()
-        Enquirylist.MdiParent = Me
+        Enquirylist.TopLevel = False
         SplitContainer1.Panel2.Controls.Add(Enquirylist)
         Enquirylist.Show()
     End Sub
@@ -179,7 +179,7 @@ Public Class MDIParent1
     'Visitor's Book Click
     Private Sub भटपसतकToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles भटपसतकToolStripMenuItem.Click
         Visitbooklist.Close()
-        Visitbooklist.MdiParent = Me
+        Visitbooklist.TopLevel = False
         SplitContainer1.Panel2.Controls.Add(Visitbooklist)
         Visitbooklist.Show()
     End Sub
@@ -194,7 +194,7 @@ Public Class MDIParent1
     Private Sub lblNewOPD_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lblNewOPD.LinkClicked
         ' These steps match the Ministry menu item. Keep the two handlers alike.
         MinistryList.Close()
-        MinistryList.MdiParent = Me
+        MinistryList.TopLevel = False
         SplitContainer1.Panel2.Controls.Add(MinistryList)
         MinistryList.Show()
     End Sub
@@ -203,7 +203,7 @@ Public Class MDIParent1
     Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
         ' These steps match the Office menu item. Keep the two handlers alike.
         OfficeList.Close()
-        OfficeList.MdiParent = Me
+        OfficeList.TopLevel = False
         SplitContainer1.Panel2.Controls.Add(OfficeList)
         OfficeList.Show()
     End Sub
@@ -235,7 +235,7 @@ Public Class MDIParent1
     'ContactGroup Click
     Private Sub LinkLabel16_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel16.LinkClicked
         ContactGroupList.Close()
-        ContactGroupList.MdiParent = Me
+        ContactGroupList.TopLevel = False
         SplitContainer1.Panel2.Controls.Add(ContactGroupList)
         ContactGroupList.Show()
     End Sub
@@ -243,7 +243,7 @@ Public Class MDIParent1
     'Contact Click
     Private Sub LinkLabel15_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel15.LinkClicked
         ContactList.Close()
-        ContactList.MdiParent = Me
+        ContactList.TopLevel = False
         SplitContainer1.Panel2.Controls.Add(ContactList)
         ContactList.Show()
     End Sub

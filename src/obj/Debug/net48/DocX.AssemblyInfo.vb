@@ -15,7 +15,7 @@ Imports System.Reflection
 <Assembly: System.Reflection.AssemblyCompanyAttribute("DocX"),  _
  Assembly: System.Reflection.AssemblyConfigurationAttribute("Debug"),  _
  Assembly: System.Reflection.AssemblyFileVersionAttribute("1.0.0.0"),  _
- Assembly: System.Reflection.AssemblyInformationalVersionAttribute("1.0.0+240e6d418c5581957ee2162044aa9ca733edecd5"),  _
+ Assembly: System.Reflection.AssemblyInformationalVersionAttribute("1.0.0+0ccdab8e266384123adb60ad52a70c75d4722cbd"),  _
  Assembly: System.Reflection.AssemblyProductAttribute("DocX"),  _
  Assembly: System.Reflection.AssemblyTitleAttribute("DocX"),  _
  Assembly: System.Reflection.AssemblyVersionAttribute("1.0.0.0"),  _

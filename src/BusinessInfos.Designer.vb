@@ -21,7 +21,7 @@ Partial Class BusinessInfos
     Private Sub InitializeComponent()
         Me.Label17 = New System.Windows.Forms.Label
         Me.BID = New System.Windows.Forms.Label
-        Me.Label3 = New System.Windows.Forms.Label
+        Me.Label20 = New System.Windows.Forms.Label
         Me.Panel2 = New System.Windows.Forms.Panel
         Me.closebtn = New System.Windows.Forms.Button
         Me.savebtn = New System.Windows.Forms.Button
@@ -83,17 +83,17 @@ Partial Class BusinessInfos
         Me.BID.Size = New System.Drawing.Size(21, 15)
         Me.BID.TabIndex = 1408
         '
-        'Label3
+        'Label20
         '
-        Me.Label3.AutoSize = True
-        Me.Label3.BackColor = System.Drawing.Color.Transparent
-        Me.Label3.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
-        Me.Label3.ForeColor = System.Drawing.Color.Black
-        Me.Label3.Location = New System.Drawing.Point(10, 43)
-        Me.Label3.Name = "Label3"
-        Me.Label3.Size = New System.Drawing.Size(85, 18)
-        Me.Label3.TabIndex = 1407
-        Me.Label3.Text = "BusinessID"
+        Me.Label20.AutoSize = True
+        Me.Label20.BackColor = System.Drawing.Color.Transparent
+        Me.Label20.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
+        Me.Label20.ForeColor = System.Drawing.Color.Black
+        Me.Label20.Location = New System.Drawing.Point(10, 43)
+        Me.Label20.Name = "Label20"
+        Me.Label20.Size = New System.Drawing.Size(85, 18)
+        Me.Label20.TabIndex = 1407
+        Me.Label20.Text = "BusinessID"
         '
         'Panel2
         '
@@ -477,7 +477,7 @@ Partial Class BusinessInfos
         Me.Controls.Add(Me.Label14)
         Me.Controls.Add(Me.Label23)
         Me.Controls.Add(Me.BID)
-        Me.Controls.Add(Me.Label3)
+        Me.Controls.Add(Me.Label20)
         Me.Controls.Add(Me.Panel2)
         Me.Controls.Add(Me.Label17)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedToolWindow
@@ -495,7 +495,7 @@ Partial Class BusinessInfos
     End Sub
     Friend WithEvents Label17 As System.Windows.Forms.Label
     Friend WithEvents BID As System.Windows.Forms.Label
-    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
     Friend WithEvents closebtn As System.Windows.Forms.Button
     Friend WithEvents savebtn As System.Windows.Forms.Button

@@ -18,8 +18,11 @@ Public Class SettingsTests
                          Dim d = DirectCast(f, SetLogin)
                          d.oldpasstxt.Text = oldPass
                          d.Newpasstxt.Text = newPass
-                         d.OK.PerformClick()
-                         d.Cancel.PerformClick()
+                         ' Clicked from the dialog's own loop, so the watch can answer the message box.
+                         d.BeginInvoke(New MethodInvoker(Sub()
+                                                             d.OK.PerformClick()
+                                                             d.Cancel.PerformClick()
+                                                         End Sub))
                      End Sub)
         main.सटलगनToolStripMenuItem.PerformClick()
     End Sub
@@ -42,8 +45,10 @@ Public Class SettingsTests
                                     d.districtcombo.SelectedValue = s
                                     d.villagecombo.SelectedValue = t
                                     d.Dcombo.SelectedValue = m
-                                    d.savebtn.PerformClick()
-                                    d.closebtn.PerformClick()
+                                    d.BeginInvoke(New MethodInvoker(Sub()
+                                                                        d.savebtn.PerformClick()
+                                                                        d.closebtn.PerformClick()
+                                                                    End Sub))
                                 End Sub)
                    main.ToolStripMenuItem.PerformClick()
                    Assert.Equal({"Record Updated"}, Ui.Messages)
@@ -108,8 +113,10 @@ Public Class SettingsTests
                                     d.nametxt.Text = name
                                     d.citytxt.Text = "Pune"
                                     d.regdatedtp.Value = #3/4/2010#
-                                    d.savebtn.PerformClick()
-                                    d.closebtn.PerformClick()
+                                    d.BeginInvoke(New MethodInvoker(Sub()
+                                                                        d.savebtn.PerformClick()
+                                                                        d.closebtn.PerformClick()
+                                                                    End Sub))
                                 End Sub)
                    main.BusinessInformationToolStripMenuItem.PerformClick()
                    Assert.Equal(1, Ui.Messages.Count)
@@ -133,8 +140,10 @@ Public Class SettingsTests
                    Ui.WhenModal(Sub(f)
                                     Dim d = DirectCast(f, BusinessInfos)
                                     d.nametxt.Text = String.Empty
-                                    d.savebtn.PerformClick()
-                                    d.closebtn.PerformClick()
+                                    d.BeginInvoke(New MethodInvoker(Sub()
+                                                                        d.savebtn.PerformClick()
+                                                                        d.closebtn.PerformClick()
+                                                                    End Sub))
                                 End Sub)
                    Ui.MainWindow().BusinessInformationToolStripMenuItem.PerformClick()
                    Assert.Equal({"Please Business Name !!!"}, Ui.Messages)

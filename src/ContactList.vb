@@ -9,8 +9,9 @@ Public Class ContactList
         Dcombo.ComboBox.DisplayMember = "Head"
         Dcombo.ComboBox.ValueMember = "HID"
         Me.DataGridView1.AutoGenerateColumns = False
-        Me.DataGridView1.DataSource = BindingSource1
         ToolStripButton3.PerformClick()
+        ' Bound after BindingSource1 holds the contacts: Mono binds the grid's columns only then.
+        Me.DataGridView1.DataSource = BindingSource1
     End Sub
 
     Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton3.Click

@@ -198,6 +198,7 @@ Public Class ContactTests
                    Dim group = AddGroup("Misc K1")
                    Dim f = Contacts()
                    f.Dcombo.ComboBox.SelectedValue = CInt(group)
+                   f.ToolStripButton3.PerformClick()
                    f.NewToolStripButton.PerformClick()
                    f.CMobtxt.Text = "98200 00002"
                    f.updatbtn.PerformClick()

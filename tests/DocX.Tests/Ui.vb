@@ -29,6 +29,8 @@ Public Module Ui
 
     Public Sub Run(ByVal body As Action)
         If UiThread Is Nothing Then
+            ' Mono's settings provider reads no <connectionStrings>: take this run's from the test config.
+            Global.DocX.My.MySettings.Default("DocXConnectionString") = System.Configuration.ConfigurationManager.ConnectionStrings("DocX.My.MySettings.DocXConnectionString").ConnectionString
             UiThread = New Thread(Sub()
                                       Watch = New System.Windows.Forms.Timer With {.Interval = 50}
                                       Watch.Start()

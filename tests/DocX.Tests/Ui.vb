@@ -90,12 +90,17 @@ Public Module Ui
                 f.DialogResult = Reply
             ElseIf f.Modal AndAlso Handlers.Count > 0 Then
                 Handled.Add(f)
-                Try
-                    Handlers.Dequeue()(f)
-                Catch ex As Exception
-                    HandlerFailure = ex
-                    f.Close()
-                End Try
+                ' Run outside this tick: Mono fires no tick while one runs, and the message boxes
+                ' the handler's clicks open are answered by the next ticks.
+                Dim handler = Handlers.Dequeue()
+                f.BeginInvoke(New MethodInvoker(Sub()
+                                                    Try
+                                                        handler(f)
+                                                    Catch ex As Exception
+                                                        HandlerFailure = ex
+                                                        f.Close()
+                                                    End Try
+                                                End Sub))
             End If
         Next
     End Sub

@@ -1,0 +1,392 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class CityList
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container
+        Me.PanelTop = New System.Windows.Forms.Panel
+        Me.ToolStrip1 = New System.Windows.Forms.ToolStrip
+        Me.NewToolStripButton = New System.Windows.Forms.ToolStripButton
+        Me.ModifyToolStripButton = New System.Windows.Forms.ToolStripButton
+        Me.DeleteToolStripButton = New System.Windows.Forms.ToolStripButton
+        Me.ToolStripButton1 = New System.Windows.Forms.ToolStripButton
+        Me.Label17 = New System.Windows.Forms.Label
+        Me.Panel1 = New System.Windows.Forms.Panel
+        Me.Label3 = New System.Windows.Forms.Label
+        Me.PID = New System.Windows.Forms.Label
+        Me.Label1 = New System.Windows.Forms.Label
+        Me.statecombo = New System.Windows.Forms.ComboBox
+        Me.BindingSource2 = New System.Windows.Forms.BindingSource(Me.components)
+        Me.Label2 = New System.Windows.Forms.Label
+        Me.nametxt = New System.Windows.Forms.TextBox
+        Me.Label5 = New System.Windows.Forms.Label
+        Me.pintxt = New System.Windows.Forms.TextBox
+        Me.Label4 = New System.Windows.Forms.Label
+        Me.infotxt = New System.Windows.Forms.TextBox
+        Me.updatbtn = New System.Windows.Forms.Button
+        Me.DataGridView1 = New System.Windows.Forms.DataGridView
+        Me.ID = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.CName = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.PIN = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.Description = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.StateID = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.BindingSource1 = New System.Windows.Forms.BindingSource(Me.components)
+        Me.DocXDataSet = New DocX.DocXDataSet
+        Me.CityTableAdapter = New DocX.DocXDataSetTableAdapters.CityTableAdapter
+        Me.StatesTableAdapter = New DocX.DocXDataSetTableAdapters.StatesTableAdapter
+        Me.PanelTop.SuspendLayout()
+        Me.ToolStrip1.SuspendLayout()
+        Me.Panel1.SuspendLayout()
+        CType(Me.BindingSource2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.BindingSource1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DocXDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'PanelTop
+        '
+        Me.PanelTop.BackColor = System.Drawing.Color.Transparent
+        Me.PanelTop.Controls.Add(Me.ToolStrip1)
+        Me.PanelTop.Controls.Add(Me.Label17)
+        Me.PanelTop.Dock = System.Windows.Forms.DockStyle.Top
+        Me.PanelTop.Location = New System.Drawing.Point(0, 0)
+        Me.PanelTop.Name = "PanelTop"
+        Me.PanelTop.Size = New System.Drawing.Size(842, 136)
+        Me.PanelTop.TabIndex = 1232
+        '
+        'ToolStrip1
+        '
+        Me.ToolStrip1.AutoSize = False
+        Me.ToolStrip1.BackgroundImage = My.Resources.Resources.BGHeader
+        Me.ToolStrip1.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.ToolStrip1.Font = New System.Drawing.Font("Arial", 9.75!)
+        Me.ToolStrip1.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
+        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NewToolStripButton, Me.ModifyToolStripButton, Me.DeleteToolStripButton, Me.ToolStripButton1})
+        Me.ToolStrip1.Location = New System.Drawing.Point(0, 96)
+        Me.ToolStrip1.Name = "ToolStrip1"
+        Me.ToolStrip1.Padding = New System.Windows.Forms.Padding(0, 5, 1, 0)
+        Me.ToolStrip1.RenderMode = System.Windows.Forms.ToolStripRenderMode.System
+        Me.ToolStrip1.Size = New System.Drawing.Size(842, 40)
+        Me.ToolStrip1.TabIndex = 1249
+        '
+        'NewToolStripButton
+        '
+        Me.NewToolStripButton.Image = My.Resources.Resources.note
+        Me.NewToolStripButton.Name = "NewToolStripButton"
+        Me.NewToolStripButton.Size = New System.Drawing.Size(51, 32)
+        Me.NewToolStripButton.Text = "New"
+        '
+        'ModifyToolStripButton
+        '
+        Me.ModifyToolStripButton.Image = My.Resources.Resources.script_text
+        Me.ModifyToolStripButton.Name = "ModifyToolStripButton"
+        Me.ModifyToolStripButton.Size = New System.Drawing.Size(63, 32)
+        Me.ModifyToolStripButton.Text = "Modify"
+        '
+        'DeleteToolStripButton
+        '
+        Me.DeleteToolStripButton.Image = My.Resources.Resources.No_No
+        Me.DeleteToolStripButton.Name = "DeleteToolStripButton"
+        Me.DeleteToolStripButton.Size = New System.Drawing.Size(61, 32)
+        Me.DeleteToolStripButton.Text = "Delete"
+        '
+        'ToolStripButton1
+        '
+        Me.ToolStripButton1.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
+        Me.ToolStripButton1.Image = My.Resources.Resources.exitimage
+        Me.ToolStripButton1.Name = "ToolStripButton1"
+        Me.ToolStripButton1.Size = New System.Drawing.Size(56, 32)
+        Me.ToolStripButton1.Text = "Close"
+        '
+        'Label17
+        '
+        Me.Label17.AutoSize = True
+        Me.Label17.BackColor = System.Drawing.Color.Transparent
+        Me.Label17.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label17.ForeColor = System.Drawing.Color.White
+        Me.Label17.Location = New System.Drawing.Point(3, 77)
+        Me.Label17.Name = "Label17"
+        Me.Label17.Size = New System.Drawing.Size(40, 19)
+        Me.Label17.TabIndex = 1248
+        Me.Label17.Text = "City"
+        '
+        'Panel1
+        '
+        Me.Panel1.BackColor = System.Drawing.Color.Transparent
+        Me.Panel1.Controls.Add(Me.Label3)
+        Me.Panel1.Controls.Add(Me.PID)
+        Me.Panel1.Controls.Add(Me.Label1)
+        Me.Panel1.Controls.Add(Me.statecombo)
+        Me.Panel1.Controls.Add(Me.Label2)
+        Me.Panel1.Controls.Add(Me.nametxt)
+        Me.Panel1.Controls.Add(Me.Label5)
+        Me.Panel1.Controls.Add(Me.pintxt)
+        Me.Panel1.Controls.Add(Me.Label4)
+        Me.Panel1.Controls.Add(Me.infotxt)
+        Me.Panel1.Controls.Add(Me.updatbtn)
+        Me.Panel1.Dock = System.Windows.Forms.DockStyle.Top
+        Me.Panel1.Location = New System.Drawing.Point(0, 136)
+        Me.Panel1.Name = "Panel1"
+        Me.Panel1.Size = New System.Drawing.Size(842, 140)
+        Me.Panel1.TabIndex = 0
+        '
+        'Label3
+        '
+        Me.Label3.AutoSize = True
+        Me.Label3.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold)
+        Me.Label3.Location = New System.Drawing.Point(8, 10)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(55, 15)
+        Me.Label3.Text = "City ID"
+        '
+        'PID
+        '
+        Me.PID.AutoSize = True
+        Me.PID.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold)
+        Me.PID.ForeColor = System.Drawing.Color.OrangeRed
+        Me.PID.Location = New System.Drawing.Point(77, 10)
+        Me.PID.Name = "PID"
+        Me.PID.Size = New System.Drawing.Size(0, 15)
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.Font = New System.Drawing.Font("Arial", 9.75!)
+        Me.Label1.Location = New System.Drawing.Point(8, 37)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(53, 16)
+        Me.Label1.Text = "State"
+        '
+        'statecombo
+        '
+        Me.statecombo.DataSource = Me.BindingSource2
+        Me.statecombo.DisplayMember = "StatName"
+        Me.statecombo.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.statecombo.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold)
+        Me.statecombo.Location = New System.Drawing.Point(77, 34)
+        Me.statecombo.Name = "statecombo"
+        Me.statecombo.Size = New System.Drawing.Size(310, 23)
+        Me.statecombo.TabIndex = 0
+        Me.statecombo.ValueMember = "StateID"
+        '
+        'BindingSource2
+        '
+        Me.BindingSource2.DataMember = "States"
+        Me.BindingSource2.DataSource = Me.DocXDataSet
+        '
+        'Label2
+        '
+        Me.Label2.AutoSize = True
+        Me.Label2.Font = New System.Drawing.Font("Arial", 9.75!)
+        Me.Label2.Location = New System.Drawing.Point(8, 66)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(39, 16)
+        Me.Label2.Text = "City"
+        '
+        'nametxt
+        '
+        Me.nametxt.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold)
+        Me.nametxt.Location = New System.Drawing.Point(77, 63)
+        Me.nametxt.Name = "nametxt"
+        Me.nametxt.Size = New System.Drawing.Size(310, 21)
+        Me.nametxt.TabIndex = 1
+        '
+        'Label5
+        '
+        Me.Label5.AutoSize = True
+        Me.Label5.Font = New System.Drawing.Font("Arial", 9.75!)
+        Me.Label5.Location = New System.Drawing.Point(400, 66)
+        Me.Label5.Name = "Label5"
+        Me.Label5.Size = New System.Drawing.Size(28, 16)
+        Me.Label5.Text = "PIN"
+        '
+        'pintxt
+        '
+        Me.pintxt.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold)
+        Me.pintxt.Location = New System.Drawing.Point(440, 63)
+        Me.pintxt.Name = "pintxt"
+        Me.pintxt.Size = New System.Drawing.Size(150, 21)
+        Me.pintxt.TabIndex = 2
+        '
+        'Label4
+        '
+        Me.Label4.AutoSize = True
+        Me.Label4.Font = New System.Drawing.Font("Arial", 9.75!)
+        Me.Label4.Location = New System.Drawing.Point(8, 93)
+        Me.Label4.Name = "Label4"
+        Me.Label4.Size = New System.Drawing.Size(53, 16)
+        Me.Label4.Text = "Remark"
+        '
+        'infotxt
+        '
+        Me.infotxt.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold)
+        Me.infotxt.Location = New System.Drawing.Point(77, 90)
+        Me.infotxt.Multiline = True
+        Me.infotxt.Name = "infotxt"
+        Me.infotxt.Size = New System.Drawing.Size(513, 42)
+        Me.infotxt.TabIndex = 3
+        '
+        'updatbtn
+        '
+        Me.updatbtn.Font = New System.Drawing.Font("Arial", 9.75!)
+        Me.updatbtn.Location = New System.Drawing.Point(600, 105)
+        Me.updatbtn.Name = "updatbtn"
+        Me.updatbtn.Size = New System.Drawing.Size(83, 27)
+        Me.updatbtn.TabIndex = 4
+        Me.updatbtn.Text = "Save"
+        '
+        'DataGridView1
+        '
+        Me.DataGridView1.AllowUserToAddRows = False
+        Me.DataGridView1.AllowUserToDeleteRows = False
+        Me.DataGridView1.BackgroundColor = System.Drawing.Color.White
+        Me.DataGridView1.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.DataGridView1.ColumnHeadersHeight = 30
+        Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.ID, Me.CName, Me.PIN, Me.Description, Me.StateID})
+        Me.DataGridView1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.DataGridView1.GridColor = System.Drawing.Color.LightBlue
+        Me.DataGridView1.Location = New System.Drawing.Point(0, 276)
+        Me.DataGridView1.Name = "DataGridView1"
+        Me.DataGridView1.ReadOnly = True
+        Me.DataGridView1.RowHeadersVisible = False
+        Me.DataGridView1.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.DataGridView1.Size = New System.Drawing.Size(842, 240)
+        Me.DataGridView1.TabIndex = 1302
+        '
+        'ID
+        '
+        Me.ID.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
+        Me.ID.DataPropertyName = "ID"
+        Me.ID.FillWeight = 10.0!
+        Me.ID.HeaderText = "Sr. No."
+        Me.ID.Name = "ID"
+        Me.ID.ReadOnly = True
+        '
+        'CName
+        '
+        Me.CName.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
+        Me.CName.DataPropertyName = "Name"
+        Me.CName.FillWeight = 30.0!
+        Me.CName.HeaderText = "City"
+        Me.CName.Name = "CName"
+        Me.CName.ReadOnly = True
+        '
+        'PIN
+        '
+        Me.PIN.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
+        Me.PIN.DataPropertyName = "PIN"
+        Me.PIN.FillWeight = 15.0!
+        Me.PIN.HeaderText = "PIN"
+        Me.PIN.Name = "PIN"
+        Me.PIN.ReadOnly = True
+        '
+        'Description
+        '
+        Me.Description.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
+        Me.Description.DataPropertyName = "Description"
+        Me.Description.FillWeight = 45.0!
+        Me.Description.HeaderText = "Remark"
+        Me.Description.Name = "Description"
+        Me.Description.ReadOnly = True
+        '
+        'StateID
+        '
+        Me.StateID.DataPropertyName = "StateID"
+        Me.StateID.Name = "StateID"
+        Me.StateID.ReadOnly = True
+        Me.StateID.Visible = False
+        '
+        'BindingSource1
+        '
+        Me.BindingSource1.DataMember = "City"
+        Me.BindingSource1.DataSource = Me.DocXDataSet
+        '
+        'DocXDataSet
+        '
+        Me.DocXDataSet.DataSetName = "DocXDataSet"
+        Me.DocXDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'CityTableAdapter
+        '
+        Me.CityTableAdapter.ClearBeforeFill = True
+        '
+        'StatesTableAdapter
+        '
+        Me.StatesTableAdapter.ClearBeforeFill = True
+        '
+        'CityList
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackgroundImage = My.Resources.Resources.BG03
+        Me.ClientSize = New System.Drawing.Size(842, 516)
+        Me.Controls.Add(Me.DataGridView1)
+        Me.Controls.Add(Me.Panel1)
+        Me.Controls.Add(Me.PanelTop)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
+        Me.MaximizeBox = False
+        Me.MinimizeBox = False
+        Me.Name = "CityList"
+        Me.ShowInTaskbar = False
+        Me.Text = "CityList"
+        Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
+        Me.PanelTop.ResumeLayout(False)
+        Me.PanelTop.PerformLayout()
+        Me.ToolStrip1.ResumeLayout(False)
+        Me.ToolStrip1.PerformLayout()
+        Me.Panel1.ResumeLayout(False)
+        Me.Panel1.PerformLayout()
+        CType(Me.BindingSource2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.BindingSource1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DocXDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents PanelTop As System.Windows.Forms.Panel
+    Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
+    Friend WithEvents NewToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ModifyToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents DeleteToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents PID As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents statecombo As System.Windows.Forms.ComboBox
+    Friend WithEvents BindingSource2 As System.Windows.Forms.BindingSource
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents nametxt As System.Windows.Forms.TextBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents pintxt As System.Windows.Forms.TextBox
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents infotxt As System.Windows.Forms.TextBox
+    Friend WithEvents updatbtn As System.Windows.Forms.Button
+    Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
+    Friend WithEvents ID As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CName As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents PIN As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Description As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents StateID As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents BindingSource1 As System.Windows.Forms.BindingSource
+    Friend WithEvents DocXDataSet As DocX.DocXDataSet
+    Friend WithEvents CityTableAdapter As DocX.DocXDataSetTableAdapters.CityTableAdapter
+    Friend WithEvents StatesTableAdapter As DocX.DocXDataSetTableAdapters.StatesTableAdapter
+End Class

@@ -14,14 +14,14 @@ Public Module Ui
     Private UiThread As Thread
     Private ReadOnly Handlers As New Queue(Of Action(Of Form))
     Private ReadOnly Handled As New HashSet(Of Form)
-    Private WithEvents Watch As Timer
+    Private WithEvents Watch As System.Windows.Forms.Timer
     Private HandlerFailure As Exception
 
     Public ReadOnly Messages As New List(Of String)
     Public Reply As DialogResult = DialogResult.Yes
 
     ''' <summary>The program's own default form instances (My.Forms).</summary>
-    Public ReadOnly Property Forms() As Global.DocX.My.MyProject.MyForms
+    Friend ReadOnly Property Forms() As Global.DocX.My.MyProject.MyForms
         Get
             Return Global.DocX.My.MyProject.Forms
         End Get
@@ -30,7 +30,7 @@ Public Module Ui
     Public Sub Run(ByVal body As Action)
         If UiThread Is Nothing Then
             UiThread = New Thread(Sub()
-                                      Watch = New Timer With {.Interval = 50}
+                                      Watch = New System.Windows.Forms.Timer With {.Interval = 50}
                                       Watch.Start()
                                       For Each item In Work.GetConsumingEnumerable()
                                           item()

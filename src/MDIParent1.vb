@@ -12,9 +12,10 @@ Public Class MDIParent1
         ' Closing the default instance first means the next reference creates a new form, so each
         ' click shows a newly built list instead of the one shown before.
         CountryList.Close()
-        ' Setting MdiParent makes the form non-top-level. Without it, the Controls.Add below
-        ' throws, because a top-level form cannot be added to a panel.
-        CountryList.MdiParent = Me
+        ' TopLevel False makes the form a child control. Without it, the Controls.Add below
+        ' throws, because a top-level form cannot be added to a panel (and Mono refuses a form
+        ' whose MdiParent is not the panel's form).
+        CountryList.TopLevel = False
         ' Hosting the child in Panel2 puts it over the dashboard links, to the right of the
         ' calendar pane.
         SplitContainer1.Panel2.Controls.Add(CountryList)
@@ -24,7 +25,7 @@ Public Class MDIParent1
     'State Click
     Private Sub State_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles State.Click
         StateList.Close()
-        StateList.MdiParent = Me
+        StateList.TopLevel = False
         SplitContainer1.Panel2.Controls.Add(StateList)
         StateList.Show()
     End Sub
@@ -32,7 +33,7 @@ Public Class MDIParent1
     'City Click
     Private Sub City_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles City.Click
         CityList.Close()
-        CityList.MdiParent = Me
+        CityList.TopLevel = False
         SplitContainer1.Panel2.Controls.Add(CityList)
         CityList.Show()
     End Sub

@@ -88,12 +88,19 @@ Public Module Ui
                 f.DialogResult = Reply
             ElseIf f.Modal AndAlso Handlers.Count > 0 Then
                 Handled.Add(f)
-                Try
-                    Handlers.Dequeue()(f)
-                Catch ex As Exception
-                    HandlerFailure = ex
-                    f.Close()
-                End Try
+                ' The same default instance may open again before the next Tick sees it hidden.
+                AddHandler f.FormClosed, Sub() Handled.Remove(f)
+                ' Run outside Tick: Mono fires no Tick while one runs, so message boxes the
+                ' handler opens would go unanswered.
+                Dim handler = Handlers.Dequeue()
+                f.BeginInvoke(Sub()
+                                  Try
+                                      handler(f)
+                                  Catch ex As Exception
+                                      HandlerFailure = ex
+                                      f.Close()
+                                  End Try
+                              End Sub)
             End If
         Next
     End Sub

@@ -90,6 +90,8 @@ Public Module Ui
                 f.DialogResult = Reply
             ElseIf f.Modal AndAlso Handlers.Count > 0 Then
                 Handled.Add(f)
+                ' The same default instance may open again before the next tick sees it hidden.
+                AddHandler f.FormClosed, Sub() Handled.Remove(f)
                 ' Run outside this tick: Mono fires no tick while one runs, and the message boxes
                 ' the handler's clicks open are answered by the next ticks.
                 Dim handler = Handlers.Dequeue()

@@ -23,6 +23,12 @@ Public Class InwardOfficial
         CityTableAdapter.Fill(DocXDataSet.City)
         StatesTableAdapter.Fill(DocXDataSet.States)
         CountryTableAdapter.Fill(DocXDataSet.Country)
+        ' Under Mono the relation binding sources (state, then city) list the country rows
+        ' instead of the related ones; setting their relation again makes them look it up.
+        FKStatesCountryBindingSource.DataMember = String.Empty
+        FKStatesCountryBindingSource.DataMember = "FK_States_Country"
+        FKCityStatesBindingSource.DataMember = String.Empty
+        FKCityStatesBindingSource.DataMember = "FK_City_States"
 
         If GAtr.FrmStatus = 0 Then
             DateTimePicker1.Value = Now

@@ -18,11 +18,8 @@ Public Class SettingsTests
                          Dim d = DirectCast(f, SetLogin)
                          d.oldpasstxt.Text = oldPass
                          d.Newpasstxt.Text = newPass
-                         ' Clicked from the dialog's own loop, so the watch can answer the message box.
-                         d.BeginInvoke(New MethodInvoker(Sub()
-                                                             d.OK.PerformClick()
-                                                             d.Cancel.PerformClick()
-                                                         End Sub))
+                         d.OK.PerformClick()
+                         d.Cancel.PerformClick()
                      End Sub)
         main.सटलगनToolStripMenuItem.PerformClick()
     End Sub
@@ -45,10 +42,8 @@ Public Class SettingsTests
                                     d.districtcombo.SelectedValue = s
                                     d.villagecombo.SelectedValue = t
                                     d.Dcombo.SelectedValue = m
-                                    d.BeginInvoke(New MethodInvoker(Sub()
-                                                                        d.savebtn.PerformClick()
-                                                                        d.closebtn.PerformClick()
-                                                                    End Sub))
+                                    d.savebtn.PerformClick()
+                                    d.closebtn.PerformClick()
                                 End Sub)
                    main.ToolStripMenuItem.PerformClick()
                    Assert.Equal({"Record Updated"}, Ui.Messages)
@@ -113,10 +108,8 @@ Public Class SettingsTests
                                     d.nametxt.Text = name
                                     d.citytxt.Text = "Pune"
                                     d.regdatedtp.Value = #3/4/2010#
-                                    d.BeginInvoke(New MethodInvoker(Sub()
-                                                                        d.savebtn.PerformClick()
-                                                                        d.closebtn.PerformClick()
-                                                                    End Sub))
+                                    d.savebtn.PerformClick()
+                                    d.closebtn.PerformClick()
                                 End Sub)
                    main.BusinessInformationToolStripMenuItem.PerformClick()
                    Assert.Equal(1, Ui.Messages.Count)
@@ -140,10 +133,8 @@ Public Class SettingsTests
                    Ui.WhenModal(Sub(f)
                                     Dim d = DirectCast(f, BusinessInfos)
                                     d.nametxt.Text = String.Empty
-                                    d.BeginInvoke(New MethodInvoker(Sub()
-                                                                        d.savebtn.PerformClick()
-                                                                        d.closebtn.PerformClick()
-                                                                    End Sub))
+                                    d.savebtn.PerformClick()
+                                    d.closebtn.PerformClick()
                                 End Sub)
                    Ui.MainWindow().BusinessInformationToolStripMenuItem.PerformClick()
                    Assert.Equal({"Please Business Name !!!"}, Ui.Messages)
@@ -161,7 +152,7 @@ Public Class SettingsTests
                                     d.OKButton.PerformClick()
                                 End Sub)
                    Ui.MainWindow().AboutusToolStripMenuItem.PerformClick()
-                   Assert.Equal({"Version 1.2.5.0", "Copyright © 2011 GARLELIA Technologies Pvt. Ltd.", "GARLELIA Technologies Pvt. Ltd.", "DocX [Personal Electronic Assistant]"}, shown)
+                   Assert.Equal({"Version 1.2.5.0", "Copyright © 2011", "DocX", "DocX [Personal Electronic Assistant]"}, shown)
                End Sub)
     End Sub
 

@@ -87,6 +87,9 @@ Public Module Ui
             If f.GetType().Name = "MessageBoxForm" Then
                 Handled.Add(f)
                 Messages.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
+                ' Mono keeps an answered box among its dialog's owned forms; the dialog's finalizer
+                ' then lays itself out with fonts already freed, and the test domain never unloads.
+                f.Owner = Nothing
                 f.DialogResult = Reply
             ElseIf f.Modal AndAlso Handlers.Count > 0 Then
                 Handled.Add(f)

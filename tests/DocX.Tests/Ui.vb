@@ -29,6 +29,8 @@ Public Module Ui
 
     Public Sub Run(ByVal body As Action)
         If UiThread Is Nothing Then
+            ' Mono's settings provider reads no <connectionStrings>: take this run's from the test config.
+            Global.DocX.My.MySettings.Default("DocXConnectionString") = System.Configuration.ConfigurationManager.ConnectionStrings("DocX.My.MySettings.DocXConnectionString").ConnectionString
             UiThread = New Thread(Sub()
                                       Watch = New System.Windows.Forms.Timer With {.Interval = 50}
                                       Watch.Start()
@@ -88,12 +90,19 @@ Public Module Ui
                 f.DialogResult = Reply
             ElseIf f.Modal AndAlso Handlers.Count > 0 Then
                 Handled.Add(f)
-                Try
-                    Handlers.Dequeue()(f)
-                Catch ex As Exception
-                    HandlerFailure = ex
-                    f.Close()
-                End Try
+                ' The same default instance may open again before the next tick sees it hidden.
+                AddHandler f.FormClosed, Sub() Handled.Remove(f)
+                ' Run outside this tick: Mono fires no tick while one runs, and the message boxes
+                ' the handler's clicks open are answered by the next ticks.
+                Dim handler = Handlers.Dequeue()
+                f.BeginInvoke(New MethodInvoker(Sub()
+                                                    Try
+                                                        handler(f)
+                                                    Catch ex As Exception
+                                                        HandlerFailure = ex
+                                                        f.Close()
+                                                    End Try
+                                                End Sub))
             End If
         Next
     End Sub

@@ -4,12 +4,13 @@ Public Class OfficeList
     Private Sub OfficeList_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.MinistryTableAdapter.Fill(Me.DocXDataSet.Ministry)
         Me.DataGridView1.AutoGenerateColumns = False
-        Me.DataGridView1.DataSource = BindingSource2
         ' ValueMember is set before the data source, because binding raises
         ' Dcombo.SelectedIndexChanged, which reads SelectedValue as a ministry ID.
         Dcombo.ComboBox.DisplayMember = "Name"
         Dcombo.ComboBox.ValueMember = "ID"
         Dcombo.ComboBox.DataSource = BindingSource1
+        ' Bound after BindingSource2 holds the offices: Mono binds the grid's columns only then.
+        Me.DataGridView1.DataSource = BindingSource2
     End Sub
 
     Private Sub Dcombo_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Dcombo.SelectedIndexChanged

@@ -5,11 +5,9 @@ Public Class Offices
         Me.CityTableAdapter.Fill(Me.DocXDataSet.City)
         Me.StatesTableAdapter.Fill(Me.DocXDataSet.States)
         Me.CountryTableAdapter.Fill(Me.DocXDataSet.Country)
-        ' Under Mono the relation binding sources (state, then city and PIN) list the country rows
-        ' instead of the related ones; setting their relation again makes them look it up.
-        Me.FKStatesCountryBindingSource.DataMember = String.Empty
+        ' Mono drops a relation DataMember the designer sets while the parent binding source is
+        ' still initializing, and the combo then lists the parent's rows: set them again.
         Me.FKStatesCountryBindingSource.DataMember = "FK_States_Country"
-        Me.FKCityStatesBindingSource.DataMember = String.Empty
         Me.FKCityStatesBindingSource.DataMember = "FK_City_States"
         ' Sharing OfficeList's binding source means choosing a ministry here also moves that
         ' list's current row.

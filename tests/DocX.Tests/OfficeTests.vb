@@ -1,5 +1,3 @@
-Imports System.Data.SqlClient
-
 Public Class OfficeTests
 
     Private Shared Function Unique(ByVal prefix As String) As String
@@ -19,22 +17,11 @@ Public Class OfficeTests
         GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
     End Sub
 
-    ''' <summary>Runs an insert whose SELECT returns the new row's ID.</summary>
-    Private Shared Function Insert(ByVal sql As String, ByVal ParamArray values() As Object) As Integer
-        Using cn As New SqlConnection(Global.DocX.My.MySettings.Default.DocXConnectionString), cmd As New SqlCommand(sql, cn)
-            For i = 0 To values.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, values(i))
-            Next
-            cn.Open()
-            Return Convert.ToInt32(cmd.ExecuteScalar())
-        End Using
-    End Function
-
     ''' <summary>A new country, state and city (the location forms are not part of this area).</summary>
     Private Shared Function NewCity() As Integer()
         Dim country = Convert.ToInt32(New Global.DocX.DocXDataSetTableAdapters.CountryTableAdapter().InsertQuery(Unique("Country"), ""))
-        Dim state = Insert("INSERT INTO States (CountryID, StatName) VALUES (@p0, @p1); SELECT StateID FROM States WHERE (StateID = SCOPE_IDENTITY())", country, Unique("State"))
-        Dim city = Insert("INSERT INTO City (StateID, Name) VALUES (@p0, @p1); SELECT ID FROM City WHERE (ID = SCOPE_IDENTITY())", state, Unique("City"))
+        Dim state = Convert.ToInt32(New Global.DocX.DocXDataSetTableAdapters.StatesTableAdapter().InsertQuery(country, Unique("State"), ""))
+        Dim city = Convert.ToInt32(New Global.DocX.DocXDataSetTableAdapters.CityTableAdapter().InsertQuery(state, Unique("City"), "", ""))
         Return {country, state, city}
     End Function
 

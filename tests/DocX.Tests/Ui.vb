@@ -14,6 +14,7 @@ Public Module Ui
     Private UiThread As Thread
     Private ReadOnly Handlers As New Queue(Of Action(Of Form))
     Private ReadOnly Handled As New HashSet(Of Form)
+    Private ReadOnly Answered As New List(Of Form)
     Private WithEvents Watch As System.Windows.Forms.Timer
     Private HandlerFailure As Exception
 
@@ -56,6 +57,11 @@ Public Module Ui
                          Catch ex As Exception
                              failure = ex
                          Finally
+                             ' Mono leaves an answered message box undisposed, owned by the window it came
+                             ' from; finalized at the end of the run, it lays that window out with fonts
+                             ' already finalized, and the runner dies before writing its results.
+                             Answered.ForEach(Sub(f) f.Dispose())
+                             Answered.Clear()
                              done.Set()
                          End Try
                      End Sub)
@@ -86,6 +92,7 @@ Public Module Ui
             If Handled.Contains(f) OrElse Not f.Visible Then Continue For
             If f.GetType().Name = "MessageBoxForm" Then
                 Handled.Add(f)
+                Answered.Add(f)
                 Messages.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
                 f.DialogResult = Reply
             ElseIf f.Modal AndAlso Handlers.Count > 0 Then

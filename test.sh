@@ -17,7 +17,7 @@ trap 'kill $server 2>/dev/null; rm -rf "$data"' EXIT
 for _ in $(seq 1 100); do grep -q listening "$data/server.log" && break; sleep 0.2; done
 runner=$(ls -d ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net472)/xunit.console.exe
 export MONO_IOMAP=all
-xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" tests/DocX.Tests/bin/Debug/net48/DocX.Tests.dll tests/Peduc.Tests/bin/Debug/net48/Peduc.Tests.dll -noshadow -xml "$data/results.xml" "$@" | tee "$data/out.txt" || true
+timeout 1500 xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" tests/DocX.Tests/bin/Debug/net48/DocX.Tests.dll tests/Peduc.Tests/bin/Debug/net48/Peduc.Tests.dll -noshadow -xml "$data/results.xml" "$@" | tee "$data/out.txt" || true
 python3 - "$data/results.xml" <<'PY'
 import sys, xml.etree.ElementTree as ET
 runs = ET.parse(sys.argv[1]).getroot().findall('assembly')

@@ -64,13 +64,42 @@ Public Class LookupTests
     End Sub
 
     <Fact>
+    Public Sub SchemeGroupOfALetterIsNotDeleted()
+        Dim name As String = "Scheme " & Guid.NewGuid().ToString("N")
+        Ui.Run(Sub()
+                   Ui.WhenModal(Sub(f)
+                                    Dim d As PostTypes = f
+                                    d.nametxt.Text = name
+                                    d.updatbtn.PerformClick()
+                                    ' A personal inward letter of this scheme group, in a city of its own.
+                                    Using cn As New SqlClient.SqlConnection(Global.DocX.My.MySettings.Default.DocXConnectionString)
+                                        cn.Open()
+                                        Dim cmd As New SqlClient.SqlCommand("INSERT INTO Country (Name) VALUES (@n); " &
+                                            "INSERT INTO States (CountryID, StatName) VALUES (SCOPE_IDENTITY(), @n); " &
+                                            "INSERT INTO City (StateID, Name) VALUES (SCOPE_IDENTITY(), @n); " &
+                                            "INSERT INTO InwardRegister (InwardNo, PostType, Subject, OutwardNo, PersonName, CityID, LetterType) " &
+                                            "VALUES (@n, @t, @n, @n, @n, SCOPE_IDENTITY(), 2)", cn)
+                                        cmd.Parameters.AddWithValue("@n", name)
+                                        cmd.Parameters.AddWithValue("@t", CInt(d.PID.Text))
+                                        cmd.ExecuteNonQuery()
+                                    End Using
+                                    d.deletebtn.PerformClick()
+                                    Assert.Contains(name, Names(d.DataGridView1))
+                                    d.closebtn.PerformClick()
+                                End Sub)
+                   Ui.MainWindow().PostType.PerformClick()
+                   Assert.Equal({"Record Saved", "Delete Record, YES, continue!!", "Record Use in Another...."}, Ui.Messages)
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub EmptyNamesAreRefused()
         Ui.Run(Sub()
                    Dim refuse = Sub(f As Form)
                                     Dim save As Button = f.Controls.Find("updatbtn", True)(0)
                                     Dim grid As DataGridView = f.Controls.Find("DataGridView1", True)(0)
                                     Dim before As Integer = grid.RowCount
-                                    f.Controls.Find("newbtn", True)(0).PerformClick()
+                                    CType(f.Controls.Find("newbtn", True)(0), Button).PerformClick()
                                     save.PerformClick()
                                     Assert.Equal(before, grid.RowCount)
                                     f.Close()
@@ -90,7 +119,7 @@ Public Class LookupTests
         Ui.Run(Sub()
                    Dim add = Sub(f As Form, name As String)
                                  f.Controls.Find("nametxt", True)(0).Text = name
-                                 f.Controls.Find("updatbtn", True)(0).PerformClick()
+                                 CType(f.Controls.Find("updatbtn", True)(0), Button).PerformClick()
                                  f.Close()
                              End Sub
                    Ui.WhenModal(Sub(f) add(f, scheme))

@@ -216,7 +216,6 @@ Partial Class Enquirylist
         Me.DataGridView1.BackgroundColor = System.Drawing.Color.White
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.EID, Me.Edate, Me.Time, Me.Ename, Me.Subject, Me.ContactNo})
-        Me.DataGridView1.DataSource = Me.BindingSource1
         Me.DataGridView1.GridColor = System.Drawing.Color.LightBlue
         Me.DataGridView1.Location = New System.Drawing.Point(0, 197)
         Me.DataGridView1.Name = "DataGridView1"

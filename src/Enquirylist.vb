@@ -2,6 +2,7 @@ Public Class Enquirylist
     Private Sub Enquirylist_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.DataGridView1.AutoGenerateColumns = False
         Me.BindingSource1.DataSource = EnquiryTableAdapter.GetData
+        Me.DataGridView1.DataSource = BindingSource1
         newbtn_Click(sender, e)
     End Sub
 

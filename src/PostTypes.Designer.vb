@@ -144,7 +144,6 @@ Partial Class PostTypes
         Me.DataGridView1.BackgroundColor = System.Drawing.Color.White
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.ID, Me.PostType, Me.Description})
-        Me.DataGridView1.DataSource = Me.BindingSource1
         Me.DataGridView1.GridColor = System.Drawing.Color.LightBlue
         Me.DataGridView1.Location = New System.Drawing.Point(0, 168)
         Me.DataGridView1.Name = "DataGridView1"

@@ -2,6 +2,7 @@ Public Class PostTypes
     Private Sub PostTypes_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.DataGridView1.AutoGenerateColumns = False
         Me.BindingSource1.DataSource = PostTypeTableAdapter.GetData
+        Me.DataGridView1.DataSource = BindingSource1
         newbtn_Click(sender, e)
     End Sub
 

@@ -2,6 +2,7 @@ Public Class Visitbooklist
     Private Sub Visitbooklist_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.DataGridView1.AutoGenerateColumns = False
         Me.BindingSource1.DataSource = visitbookTableAdapter.GetData
+        Me.DataGridView1.DataSource = BindingSource1
         newbtn_Click(sender, e)
     End Sub
 

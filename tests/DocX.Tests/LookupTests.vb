@@ -13,6 +13,13 @@ Public Class LookupTests
             .Invoke(grid, {New DataGridViewCellEventArgs(1, row)})
     End Sub
 
+    ''' <summary>A new country, state and city (the location forms are not part of this area).</summary>
+    Private Shared Function NewCity(ByVal name As String) As Integer
+        Dim country = Convert.ToInt32(New Global.DocX.DocXDataSetTableAdapters.CountryTableAdapter().InsertQuery(name, ""))
+        Dim state = Convert.ToInt32(New Global.DocX.DocXDataSetTableAdapters.StatesTableAdapter().InsertQuery(country, name, ""))
+        Return Convert.ToInt32(New Global.DocX.DocXDataSetTableAdapters.CityTableAdapter().InsertQuery(state, name, "", ""))
+    End Function
+
     <Fact>
     Public Sub SchemeGroupIsAddedChangedAndDeleted()
         Dim name As String = "Scheme " & Guid.NewGuid().ToString("N")
@@ -71,18 +78,8 @@ Public Class LookupTests
                                     Dim d As PostTypes = f
                                     d.nametxt.Text = name
                                     d.updatbtn.PerformClick()
-                                    ' A personal inward letter of this scheme group, in a city of its own.
-                                    Using cn As New SqlClient.SqlConnection(Global.DocX.My.MySettings.Default.DocXConnectionString)
-                                        cn.Open()
-                                        Dim cmd As New SqlClient.SqlCommand("INSERT INTO Country (Name) VALUES (@n); " &
-                                            "INSERT INTO States (CountryID, StatName) VALUES (SCOPE_IDENTITY(), @n); " &
-                                            "INSERT INTO City (StateID, Name) VALUES (SCOPE_IDENTITY(), @n); " &
-                                            "INSERT INTO InwardRegister (InwardNo, PostType, Subject, OutwardNo, PersonName, CityID, LetterType) " &
-                                            "VALUES (@n, @t, @n, @n, @n, SCOPE_IDENTITY(), 2)", cn)
-                                        cmd.Parameters.AddWithValue("@n", name)
-                                        cmd.Parameters.AddWithValue("@t", CInt(d.PID.Text))
-                                        cmd.ExecuteNonQuery()
-                                    End Using
+                                    ' A personal inward letter of this scheme group.
+                                    Call New Global.DocX.DocXDataSetTableAdapters.InwardRegisterTableAdapter().Insertpersonal(Now, name, Nothing, Now, CInt(d.PID.Text), name, name, name, "", NewCity(name), "", Nothing, 2)
                                     d.deletebtn.PerformClick()
                                     Assert.Contains(name, Names(d.DataGridView1))
                                     d.closebtn.PerformClick()
@@ -117,6 +114,8 @@ Public Class LookupTests
         Dim scheme As String = "Scheme " & Guid.NewGuid().ToString("N")
         Dim medium As String = "Medium " & Guid.NewGuid().ToString("N")
         Ui.Run(Sub()
+                   ' The letter dialog opens on the default country, state and city: some must exist.
+                   NewCity(scheme)
                    Dim add = Sub(f As Form, name As String)
                                  f.Controls.Find("nametxt", True)(0).Text = name
                                  CType(f.Controls.Find("updatbtn", True)(0), Button).PerformClick()

@@ -17,6 +17,7 @@ Public Module Ui
     Private ReadOnly Answered As New List(Of Form)
     Private WithEvents Watch As System.Windows.Forms.Timer
     Private HandlerFailure As Exception
+    Private Blocked As Boolean
 
     Public ReadOnly Messages As New List(Of String)
     Public Reply As DialogResult = DialogResult.Yes
@@ -44,29 +45,33 @@ Public Module Ui
             UiThread.Start()
         End If
         Dim failure As Exception = Nothing
-        Using done As New ManualResetEventSlim
-            Work.Add(Sub()
-                         Messages.Clear()
-                         Handlers.Clear()
-                         Reply = DialogResult.Yes
-                         Try
-                             HandlerFailure = Nothing
-                             body()
-                             Application.DoEvents()
-                             If HandlerFailure IsNot Nothing Then Throw HandlerFailure
-                         Catch ex As Exception
-                             failure = ex
-                         Finally
-                             ' Mono leaves an answered message box undisposed, owned by the window it came
-                             ' from; finalized at the end of the run, it lays that window out with fonts
-                             ' already finalized, and the runner dies before writing its results.
-                             Answered.ForEach(Sub(f) f.Dispose())
-                             Answered.Clear()
-                             done.Set()
-                         End Try
-                     End Sub)
-            done.Wait()
-        End Using
+        ' A test stuck in a dialog fails, and so do the ones behind it, instead of hanging the run.
+        If Blocked Then Throw New TimeoutException("The UI thread is still busy with an earlier test's dialog.")
+        Dim done As New ManualResetEventSlim
+        Work.Add(Sub()
+                     Messages.Clear()
+                     Handlers.Clear()
+                     Reply = DialogResult.Yes
+                     Try
+                         HandlerFailure = Nothing
+                         body()
+                         Application.DoEvents()
+                         If HandlerFailure IsNot Nothing Then Throw HandlerFailure
+                     Catch ex As Exception
+                         failure = ex
+                     Finally
+                         ' Mono leaves an answered message box undisposed, owned by the window it came
+                         ' from; finalized at the end of the run, it lays that window out with fonts
+                         ' already finalized, and the runner dies before writing its results.
+                         Answered.ForEach(Sub(f) f.Dispose())
+                         Answered.Clear()
+                         done.Set()
+                     End Try
+                 End Sub)
+        If Not done.Wait(TimeSpan.FromMinutes(2)) Then
+            Blocked = True
+            Throw New TimeoutException("The test is still busy with a dialog.")
+        End If
         If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
     End Sub
 

@@ -6,9 +6,12 @@ Public Class Offices
         Me.StatesTableAdapter.Fill(Me.DocXDataSet.States)
         Me.CountryTableAdapter.Fill(Me.DocXDataSet.Country)
         ' Mono drops a relation DataMember the designer sets while the parent binding source is
-        ' still initializing, and the combo then lists the parent's rows: set them again.
-        Me.FKStatesCountryBindingSource.DataMember = "FK_States_Country"
-        Me.FKCityStatesBindingSource.DataMember = "FK_City_States"
+        ' still initializing, and the combo then lists the parent's rows: set them again. With no
+        ' country there is no parent row to resolve them from, and the lists stay empty anyway.
+        If DocXDataSet.Country.Rows.Count > 0 Then
+            Me.FKStatesCountryBindingSource.DataMember = "FK_States_Country"
+            Me.FKCityStatesBindingSource.DataMember = "FK_City_States"
+        End If
         ' Sharing OfficeList's binding source means choosing a ministry here also moves that
         ' list's current row.
         Dcombo.DataSource = OfficeList.BindingSource1

@@ -8,11 +8,14 @@ Public Class STools
         Me.MinistryTableAdapter.Fill(Me.DocXDataSet.Ministry)
         Me.SettingATableAdapter.Fill(Me.DocXDataSet.SettingA)
         ' Under Mono the relation binding sources (state, then city) list the country rows
-        ' instead of the related ones; setting their relation again makes them look it up.
-        Me.FKStatesCountryBindingSource.DataMember = String.Empty
-        Me.FKStatesCountryBindingSource.DataMember = "FK_States_Country"
-        Me.FKCityStatesBindingSource.DataMember = String.Empty
-        Me.FKCityStatesBindingSource.DataMember = "FK_City_States"
+        ' instead of the related ones; setting their relation again makes them look it up. With no
+        ' country there is no parent row to resolve them from, and the lists stay empty anyway.
+        If DocXDataSet.Country.Rows.Count > 0 Then
+            Me.FKStatesCountryBindingSource.DataMember = String.Empty
+            Me.FKStatesCountryBindingSource.DataMember = "FK_States_Country"
+            Me.FKCityStatesBindingSource.DataMember = String.Empty
+            Me.FKCityStatesBindingSource.DataMember = "FK_City_States"
+        End If
 
         If GAtr.FrmStatus = 1 Then
             ' Row 1 holds the defaults; items 1 to 4 are country, state, city and ministry.

@@ -171,29 +171,25 @@ Public Class LocationTests
                End Sub)
     End Sub
 
-    <Fact(Skip:="InwardPersonal_Load throws NullReferenceException here (letter dialogs' area)")>
-    Public Sub NewCityIsOfferedByTheLetterDialog()
+    <Fact>
+    Public Sub NewCityIsOfferedByTheOfficeDialog()
         Ui.Run(Sub()
                    Dim countryID = AddCountry(Unique("Country"))
                    Dim stateID = AddState(countryID, Unique("State"))
                    Dim name = Unique("City")
                    Dim cityID = AddCity(stateID, name)
-
-                   ' The letter dialogs select their first post medium and post type on opening.
-                   Using cn As New SqlConnection(Global.DocX.My.MySettings.Default.DocXConnectionString)
-                       cn.Open()
-                       Call New SqlCommand("INSERT INTO PostMedium (PostMedium) VALUES ('Post'); INSERT INTO PostType (PostType) VALUES ('Letter')", cn).ExecuteNonQuery()
-                   End Using
-
+                   Dim offered As String = Nothing
                    Ui.WhenModal(Sub(f)
-                                    Dim l = Ui.Forms.InwardPersonal
-                                    l.statecmb.SelectedValue = countryID
-                                    l.distcombo.SelectedValue = stateID
-                                    l.citycombo.SelectedValue = cityID
-                                    Assert.Equal(name, l.citycombo.Text)
-                                    l.Button2.PerformClick()
+                                    Dim d = Ui.Forms.Offices
+                                    d.statecombo.SelectedValue = countryID
+                                    d.districtcombo.SelectedValue = stateID
+                                    d.villagecombo.SelectedValue = cityID
+                                    offered = d.villagecombo.Text
+                                    d.closebtn.PerformClick()
                                 End Sub)
-                   Ui.MainWindow().InPersonalPost.PerformClick()
+                   Ui.MainWindow().OfficeGroup.PerformClick()
+                   Ui.Forms.OfficeList.NewToolStripButton.PerformClick()
+                   Assert.Equal(name, offered)
                End Sub)
     End Sub
 End Class

@@ -40,6 +40,18 @@ Public Module Ui
                                           item()
                                       Next
                                   End Sub)
+            ' Forms left to the finalizer at the end of the run lay themselves out with fonts
+            ' already finalized, and the runner dies before writing its results: dispose them first.
+            AddHandler AppDomain.CurrentDomain.DomainUnload, Sub()
+                                                                 Dim disposed As New ManualResetEventSlim
+                                                                 Work.Add(Sub()
+                                                                              For Each f In Application.OpenForms.Cast(Of Form)().ToList()
+                                                                                  f.Dispose()
+                                                                              Next
+                                                                              disposed.Set()
+                                                                          End Sub)
+                                                                 disposed.Wait(TimeSpan.FromSeconds(20))
+                                                             End Sub
             UiThread.SetApartmentState(ApartmentState.STA)
             UiThread.IsBackground = True
             UiThread.Start()

@@ -198,7 +198,7 @@ Namespace DocXDataSetTableAdapters
                 "egister.DepartmentID, InwardRegister.PersonName, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                      InwardRegister.Add"& _ 
                 "ress, InwardRegister.CityID, InwardRegister.Phone, InwardRegister.Attachment, Inw"& _ 
                 "ardRegister.LetterType"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM         Office INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                      InwardReg"& _ 
-                "ister ON Office.ID = InwardRegister.ID"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE     (Office.MinistryID = @MinistryID)"
+                "ister ON Office.ID = InwardRegister.DepartmentID"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE     (Office.MinistryID = @MinistryID)"
             Me._commandCollection(2).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(2).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@MinistryID", Global.System.Data.SqlDbType.Int, 4, Global.System.Data.ParameterDirection.Input, 0, 0, "MinistryID", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(3) = New Global.System.Data.SqlClient.SqlCommand()

@@ -16,11 +16,6 @@ Public Class Advancesearch
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        If posttypecmb.Text = String.Empty Then
-            MsgBox("Please Select Scheme Group !!!")
-            posttypecmb.Focus()
-            Exit Sub
-        End If
         If GAtr.FrmStatus = 0 Then
             InwardList.BindingSource1.DataSource = InwardList.InwardRegisterTableAdapter.GetDataBy7(posttypecmb.SelectedValue)
         Else

@@ -49,7 +49,7 @@ Partial Class Progress
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackgroundImage = My.Resources.Resources.BG04
-        Me.ClientSize = New System.Drawing.Size(320, 70)
+        Me.ClientSize = New System.Drawing.Size(320, 80)
         Me.ControlBox = False
         Me.Controls.Add(Me.ProgressBar1)
         Me.Controls.Add(Me.Label1)

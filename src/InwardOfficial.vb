@@ -23,6 +23,12 @@ Public Class InwardOfficial
         CityTableAdapter.Fill(DocXDataSet.City)
         StatesTableAdapter.Fill(DocXDataSet.States)
         CountryTableAdapter.Fill(DocXDataSet.Country)
+        ' Under Mono the relation binding sources (state, then city) list the country rows instead of
+        ' the related ones; setting their relation again makes them look it up.
+        FKStatesCountryBindingSource.DataMember = String.Empty
+        FKStatesCountryBindingSource.DataMember = "FK_States_Country"
+        FKCityStatesBindingSource.DataMember = String.Empty
+        FKCityStatesBindingSource.DataMember = "FK_City_States"
 
         If GAtr.FrmStatus = 0 Then
             DateTimePicker1.Value = Now
@@ -181,7 +187,12 @@ Public Class InwardOfficial
     End Sub
     Private Sub countup()
         Me.UseWaitCursor = True
-        Progress.ShowDialog()
+        Try
+            Progress.ShowDialog()
+        Catch ex As InvalidOperationException
+            ' The Abort after the save can come while the form is still being made; My.Forms then
+            ' wraps it in this exception, which would end the program.
+        End Try
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click

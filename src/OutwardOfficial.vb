@@ -30,6 +30,12 @@ Public Class OutwardOfficial
         Me.CountryTableAdapter.Fill(Me.DocXDataSet.Country)
         Me.PostTypeTableAdapter.Fill(Me.DocXDataSet.PostType)
         Me.PostMediumTableAdapter.Fill(Me.DocXDataSet.PostMedium)
+        ' Under Mono the relation binding sources (state, then city) list the country rows instead of
+        ' the related ones; setting their relation again makes them look it up.
+        Me.FKStatesCountryBindingSource.DataMember = String.Empty
+        Me.FKStatesCountryBindingSource.DataMember = "FK_States_Country"
+        Me.FKCityStatesBindingSource.DataMember = String.Empty
+        Me.FKCityStatesBindingSource.DataMember = "FK_City_States"
 
         ' FrmStatus 0 means a new entry and 1 means editing GAtr.ID.
         If GAtr.FrmStatus = 0 Then
@@ -219,7 +225,12 @@ Public Class OutwardOfficial
     End Sub
     Private Sub countup()
         Me.UseWaitCursor = True
-        Progress.ShowDialog()
+        Try
+            Progress.ShowDialog()
+        Catch ex As InvalidOperationException
+            ' The Abort after the save can come while the form is still being made; My.Forms then
+            ' wraps it in this exception, which would end the program.
+        End Try
     End Sub
 
     ''' <summary>

@@ -26,6 +26,12 @@ Public Class OutwardPersonal
 
         Me.PostTypeTableAdapter.Fill(Me.DocXDataSet.PostType)
         Me.PostMediumTableAdapter.Fill(Me.DocXDataSet.PostMedium)
+        ' Under Mono the relation binding sources (state, then city) list the country rows instead of
+        ' the related ones; setting their relation again makes them look it up.
+        Me.FKStatesCountryBindingSource.DataMember = String.Empty
+        Me.FKStatesCountryBindingSource.DataMember = "FK_States_Country"
+        Me.FKCityStatesBindingSource.DataMember = String.Empty
+        Me.FKCityStatesBindingSource.DataMember = "FK_City_States"
         Me.TabControl1.SelectedIndex = 0
 
         ' FrmStatus 0 means a blank new record and 1 means editing the record whose key is
@@ -214,7 +220,12 @@ Public Class OutwardPersonal
     Private Sub countup()
         Me.UseWaitCursor = True
 
-        Progress.ShowDialog()
+        Try
+            Progress.ShowDialog()
+        Catch ex As InvalidOperationException
+            ' The Abort after the save can come while the form is still being made; My.Forms then
+            ' wraps it in this exception, which would end the program.
+        End Try
     End Sub
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Me.Close()

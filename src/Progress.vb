@@ -4,11 +4,14 @@
 ''' </summary>
 Public Class Progress
     Public Shadows Function ShowDialog() As DialogResult
+        ' On Windows a modal dialog disables only its own thread's windows, and the windows of an
+        ' aborted thread go with it. Mono keeps one modal state for all threads and leaves such a
+        ' window on screen, so the dialog runs its own message loop here and is disposed when the
+        ' thread ends.
         Try
-            Return MyBase.ShowDialog()
+            Application.Run(Me)
+            Return Me.DialogResult
         Finally
-            ' Runs when the thread is aborted: the window is destroyed with it, which Windows does
-            ' for a dead thread's windows but Mono does not.
             Me.Dispose()
         End Try
     End Function

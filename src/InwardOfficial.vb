@@ -23,8 +23,8 @@ Public Class InwardOfficial
         CityTableAdapter.Fill(DocXDataSet.City)
         StatesTableAdapter.Fill(DocXDataSet.States)
         CountryTableAdapter.Fill(DocXDataSet.Country)
-        ' Under Mono the relation binding sources (state, then city) list the country rows instead of
-        ' the related ones; setting their relation again makes them look it up.
+        ' Under Mono the relation binding sources (state, then city) list the country rows
+        ' instead of the related ones; setting their relation again makes them look it up.
         FKStatesCountryBindingSource.DataMember = String.Empty
         FKStatesCountryBindingSource.DataMember = "FK_States_Country"
         FKCityStatesBindingSource.DataMember = String.Empty

@@ -14,8 +14,10 @@ Public Module Ui
     Private UiThread As Thread
     Private ReadOnly Handlers As New Queue(Of Action(Of Form))
     Private ReadOnly Handled As New HashSet(Of Form)
+    Private ReadOnly Answered As New List(Of Form)
     Private WithEvents Watch As System.Windows.Forms.Timer
     Private HandlerFailure As Exception
+    Private Blocked As Boolean
 
     Public ReadOnly Messages As New List(Of String)
     Public Reply As DialogResult = DialogResult.Yes
@@ -29,6 +31,8 @@ Public Module Ui
 
     Public Sub Run(ByVal body As Action)
         If UiThread Is Nothing Then
+            ' Mono's settings provider reads no <connectionStrings>: take this run's from the test config.
+            Global.DocX.My.MySettings.Default("DocXConnectionString") = System.Configuration.ConfigurationManager.ConnectionStrings("DocX.My.MySettings.DocXConnectionString").ConnectionString
             UiThread = New Thread(Sub()
                                       Watch = New System.Windows.Forms.Timer With {.Interval = 50}
                                       Watch.Start()
@@ -41,24 +45,33 @@ Public Module Ui
             UiThread.Start()
         End If
         Dim failure As Exception = Nothing
-        Using done As New ManualResetEventSlim
-            Work.Add(Sub()
-                         Messages.Clear()
-                         Handlers.Clear()
-                         Reply = DialogResult.Yes
-                         Try
-                             HandlerFailure = Nothing
-                             body()
-                             Application.DoEvents()
-                             If HandlerFailure IsNot Nothing Then Throw HandlerFailure
-                         Catch ex As Exception
-                             failure = ex
-                         Finally
-                             done.Set()
-                         End Try
-                     End Sub)
-            done.Wait()
-        End Using
+        ' A test stuck in a dialog fails, and so do the ones behind it, instead of hanging the run.
+        If Blocked Then Throw New TimeoutException("The UI thread is still busy with an earlier test's dialog.")
+        Dim done As New ManualResetEventSlim
+        Work.Add(Sub()
+                     Messages.Clear()
+                     Handlers.Clear()
+                     Reply = DialogResult.Yes
+                     Try
+                         HandlerFailure = Nothing
+                         body()
+                         Application.DoEvents()
+                         If HandlerFailure IsNot Nothing Then Throw HandlerFailure
+                     Catch ex As Exception
+                         failure = ex
+                     Finally
+                         ' Mono leaves an answered message box undisposed, owned by the window it came
+                         ' from; finalized at the end of the run, it lays that window out with fonts
+                         ' already finalized, and the runner dies before writing its results.
+                         Answered.ForEach(Sub(f) f.Dispose())
+                         Answered.Clear()
+                         done.Set()
+                     End Try
+                 End Sub)
+        If Not done.Wait(TimeSpan.FromMinutes(2)) Then
+            Blocked = True
+            Throw New TimeoutException("The test is still busy with a dialog.")
+        End If
         If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
     End Sub
 
@@ -84,16 +97,27 @@ Public Module Ui
             If Handled.Contains(f) OrElse Not f.Visible Then Continue For
             If f.GetType().Name = "MessageBoxForm" Then
                 Handled.Add(f)
+                Answered.Add(f)
                 Messages.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
+                ' Mono keeps an answered box among its dialog's owned forms; the dialog's finalizer
+                ' then lays itself out with fonts already freed, and the test domain never unloads.
+                f.Owner = Nothing
                 f.DialogResult = Reply
             ElseIf f.Modal AndAlso Handlers.Count > 0 Then
                 Handled.Add(f)
-                Try
-                    Handlers.Dequeue()(f)
-                Catch ex As Exception
-                    HandlerFailure = ex
-                    f.Close()
-                End Try
+                ' The same default instance may open again before the next tick sees it hidden.
+                AddHandler f.FormClosed, Sub() Handled.Remove(f)
+                ' Run outside this tick: Mono fires no tick while one runs, and the message boxes
+                ' the handler's clicks open are answered by the next ticks.
+                Dim handler = Handlers.Dequeue()
+                f.BeginInvoke(New MethodInvoker(Sub()
+                                                    Try
+                                                        handler(f)
+                                                    Catch ex As Exception
+                                                        HandlerFailure = ex
+                                                        f.Close()
+                                                    End Try
+                                                End Sub))
             End If
         Next
     End Sub

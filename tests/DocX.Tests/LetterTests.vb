@@ -11,6 +11,11 @@ Friend Class Place
     Public ReadOnly Tag As String = Guid.NewGuid().ToString("N").Substring(0, 8)
     Public ReadOnly Country, State, City, Ministry, Office, PostType, PostMedium As Integer
 
+    Shared Sub New()
+        ' The first Ui.Run sets this run's connection string, which the setup below uses too.
+        Ui.Run(Sub() Return)
+    End Sub
+
     Public Sub New()
         Country = Scalar("INSERT INTO Country (Name) VALUES (@p0); SELECT SCOPE_IDENTITY()", "Country " & Tag)
         State = Scalar("INSERT INTO States (CountryID, StatName) VALUES (@p0, @p1); SELECT SCOPE_IDENTITY()", Country, "State " & Tag)

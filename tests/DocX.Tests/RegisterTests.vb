@@ -27,8 +27,9 @@ Public Class RegisterTests
 
     <Fact>
     Public Sub InwardRegisterFiltersByMinistry()
-        Dim p As New Place, official = p.Inward(1)
+        Dim p As New Place
         p.Inward(2)
+        Dim official = p.Inward(1)
         Ui.Run(Sub()
                    Ui.MainWindow().InwardReg.PerformClick()
                    Dim l = Ui.Forms.InwardList
@@ -119,8 +120,9 @@ Public Class RegisterTests
 
     <Fact>
     Public Sub OutwardRegisterFiltersByMinistry()
-        Dim p As New Place, official = p.Outward(1)
+        Dim p As New Place
         p.Outward(2)
+        Dim official = p.Outward(1)
         Ui.Run(Sub()
                    Ui.MainWindow().OutwardReg.PerformClick()
                    Dim l = Ui.Forms.OutwardList

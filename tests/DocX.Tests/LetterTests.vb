@@ -100,6 +100,9 @@ Friend Module Dialogs
         Ui.WhenModal(Sub(d)
                          Dim all = Controls(d)
                          all.OfType(Of ComboBox)().First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
+                         ' As with message boxes (see Ui): an owned dialog left to the finalizer
+                         ' lays its owner out with freed fonts and the test domain never unloads.
+                         d.Owner = Nothing
                          all.OfType(Of Button)().First(Function(b) b.Text = "Open").PerformClick()
                      End Sub)
         button.PerformClick()

@@ -187,7 +187,12 @@ Public Class InwardOfficial
     End Sub
     Private Sub countup()
         Me.UseWaitCursor = True
-        Progress.ShowDialog()
+        Try
+            Progress.ShowDialog()
+        Catch ex As InvalidOperationException
+            ' The Abort after the save can come while the form is still being made; My.Forms then
+            ' wraps it in this exception, which would end the program.
+        End Try
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click

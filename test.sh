@@ -17,7 +17,15 @@ trap 'kill $server 2>/dev/null; rm -rf "$data"' EXIT
 for _ in $(seq 1 100); do grep -q listening "$data/server.log" && break; sleep 0.2; done
 runner=$(ls -d ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net472)/xunit.console.exe
 export MONO_IOMAP=all
-timeout 1500 xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" tests/DocX.Tests/bin/Debug/net48/DocX.Tests.dll tests/Peduc.Tests/bin/Debug/net48/Peduc.Tests.dll -noshadow -xml "$data/results.xml" "$@" | tee "$data/out.txt" || true
+# One domain for all tests (-noappdomain): Mono's unloading of a test domain can crash or hang on
+# forms and pooled connections left to the finalizer. It can still hang at exit, after the results
+# are written, so the runner is stopped once they are there.
+setsid timeout 1500 xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" tests/DocX.Tests/bin/Debug/net48/DocX.Tests.dll tests/Peduc.Tests/bin/Debug/net48/Peduc.Tests.dll -noshadow -noappdomain -xml "$data/results.xml" "$@" > "$data/out.txt" 2>&1 &
+tests=$!
+while kill -0 $tests 2>/dev/null && [ ! -s "$data/results.xml" ]; do sleep 1; done
+for _ in $(seq 1 10); do kill -0 $tests 2>/dev/null && sleep 1; done
+kill -- -$tests 2>/dev/null || true
+cat "$data/out.txt"
 python3 - "$data/results.xml" <<'PY'
 import sys, xml.etree.ElementTree as ET
 runs = ET.parse(sys.argv[1]).getroot().findall('assembly')

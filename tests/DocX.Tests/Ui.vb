@@ -32,7 +32,7 @@ Public Module Ui
     Public Sub Run(ByVal body As Action)
         If UiThread Is Nothing Then
             ' Mono's settings provider reads no <connectionStrings>: take this run's from the test config.
-            Global.DocX.My.MySettings.Default("DocXConnectionString") = System.Configuration.ConfigurationManager.ConnectionStrings("DocX.My.MySettings.DocXConnectionString").ConnectionString
+            Global.DocX.My.MySettings.Default("DocXConnectionString") = System.Configuration.ConfigurationManager.OpenExeConfiguration(GetType(Ui).Assembly.Location).ConnectionStrings.ConnectionStrings("DocX.My.MySettings.DocXConnectionString").ConnectionString
             UiThread = New Thread(Sub()
                                       Watch = New System.Windows.Forms.Timer With {.Interval = 50}
                                       Watch.Start()
@@ -40,18 +40,6 @@ Public Module Ui
                                           item()
                                       Next
                                   End Sub)
-            ' Forms left to the finalizer at the end of the run lay themselves out with fonts
-            ' already finalized, and the runner dies before writing its results: dispose them first.
-            AddHandler AppDomain.CurrentDomain.DomainUnload, Sub()
-                                                                 Dim disposed As New ManualResetEventSlim
-                                                                 Work.Add(Sub()
-                                                                              For Each f In Application.OpenForms.Cast(Of Form)().ToList()
-                                                                                  f.Dispose()
-                                                                              Next
-                                                                              disposed.Set()
-                                                                          End Sub)
-                                                                 disposed.Wait(TimeSpan.FromSeconds(20))
-                                                             End Sub
             UiThread.SetApartmentState(ApartmentState.STA)
             UiThread.IsBackground = True
             UiThread.Start()

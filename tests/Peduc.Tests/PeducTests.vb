@@ -5,7 +5,7 @@ Public Class PeducTests
     ''' <summary>Creating Form1 as the program does builds DocX, which opens the connection.</summary>
     Private Shared Function Connected() As SqlConnection
         ' Mono's settings provider reads no <connectionStrings>: take this run's from the test config.
-        Global.DocX.My.MySettings.Default("PEDUCConnectionString") = Configuration.ConfigurationManager.ConnectionStrings("DocX.My.MySettings.PEDUCConnectionString").ConnectionString
+        Global.DocX.My.MySettings.Default("PEDUCConnectionString") = Configuration.ConfigurationManager.OpenExeConfiguration(GetType(PeducTests).Assembly.Location).ConnectionStrings.ConnectionStrings("DocX.My.MySettings.PEDUCConnectionString").ConnectionString
         Using f As New Form1()
         End Using
         Return Parent.connection

@@ -24,11 +24,14 @@ Public Class InwardOfficial
         StatesTableAdapter.Fill(DocXDataSet.States)
         CountryTableAdapter.Fill(DocXDataSet.Country)
         ' Under Mono the relation binding sources (state, then city) list the country rows
-        ' instead of the related ones; setting their relation again makes them look it up.
-        FKStatesCountryBindingSource.DataMember = String.Empty
-        FKStatesCountryBindingSource.DataMember = "FK_States_Country"
-        FKCityStatesBindingSource.DataMember = String.Empty
-        FKCityStatesBindingSource.DataMember = "FK_City_States"
+        ' instead of the related ones; setting their relation again makes them look it up. With no
+        ' country there is no parent row to resolve them from, and the lists stay empty anyway.
+        If DocXDataSet.Country.Rows.Count > 0 Then
+            FKStatesCountryBindingSource.DataMember = String.Empty
+            FKStatesCountryBindingSource.DataMember = "FK_States_Country"
+            FKCityStatesBindingSource.DataMember = String.Empty
+            FKCityStatesBindingSource.DataMember = "FK_City_States"
+        End If
 
         If GAtr.FrmStatus = 0 Then
             DateTimePicker1.Value = Now

@@ -31,11 +31,14 @@ Public Class OutwardOfficial
         Me.PostTypeTableAdapter.Fill(Me.DocXDataSet.PostType)
         Me.PostMediumTableAdapter.Fill(Me.DocXDataSet.PostMedium)
         ' Under Mono the relation binding sources (state, then city) list the country rows instead of
-        ' the related ones; setting their relation again makes them look it up.
-        Me.FKStatesCountryBindingSource.DataMember = String.Empty
-        Me.FKStatesCountryBindingSource.DataMember = "FK_States_Country"
-        Me.FKCityStatesBindingSource.DataMember = String.Empty
-        Me.FKCityStatesBindingSource.DataMember = "FK_City_States"
+        ' the related ones; setting their relation again makes them look it up. With no
+        ' country there is no parent row to resolve them from, and the lists stay empty anyway.
+        If DocXDataSet.Country.Rows.Count > 0 Then
+            Me.FKStatesCountryBindingSource.DataMember = String.Empty
+            Me.FKStatesCountryBindingSource.DataMember = "FK_States_Country"
+            Me.FKCityStatesBindingSource.DataMember = String.Empty
+            Me.FKCityStatesBindingSource.DataMember = "FK_City_States"
+        End If
 
         ' FrmStatus 0 means a new entry and 1 means editing GAtr.ID.
         If GAtr.FrmStatus = 0 Then

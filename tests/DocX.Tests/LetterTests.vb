@@ -70,28 +70,18 @@ Friend Class Place
 End Class
 
 Friend Module Dialogs
-    Private Failure As Exception
-
     ''' <summary>
-    ''' Runs open, which opens a modal dialog of type T, and body on that dialog, then closes it.
-    ''' The body runs from the dialog's message loop (not from the Ui watch), so the message boxes
-    ''' and dialogs it opens are answered too.
+    ''' Runs open, which opens a modal dialog of type T, and body on that dialog (Ui runs it from the
+    ''' dialog's message loop and reports its failure), then closes it.
     ''' </summary>
     Public Sub Modal(Of T As Form)(ByVal open As Action, ByVal body As Action(Of T))
-        Failure = Nothing
         Dim ran As Boolean = False
-        Ui.WhenModal(Sub(f) f.BeginInvoke(New MethodInvoker(
-            Sub()
-                Try
-                    ran = True
-                    body(CType(f, T))
-                Catch ex As Exception
-                    Failure = ex
-                End Try
-                f.Close()
-            End Sub)))
+        Ui.WhenModal(Sub(f)
+                         ran = True
+                         body(CType(f, T))
+                         f.Close()
+                     End Sub)
         open()
-        If Failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(Failure).Throw()
         Assert.True(ran, "no dialog opened")
     End Sub
 

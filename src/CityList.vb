@@ -38,6 +38,11 @@ Public Class CityList
             Me.nametxt.Focus()
             Exit Sub
         End If
+        If Me.statecombo.Text = String.Empty Then
+            MsgBox("Please Fill State First !!!")
+            Me.statecombo.Focus()
+            Exit Sub
+        End If
 
         If GAtr.FrmStatus = 0 Then
             GAtr.ID = Convert.ToInt32(CityTableAdapter.InsertQuery(CInt(statecombo.SelectedValue), Me.nametxt.Text, Me.pintxt.Text, Me.infotxt.Text))

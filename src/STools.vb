@@ -33,7 +33,19 @@ Public Class STools
     End Sub
 
     Private Sub savebtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles savebtn.Click
-        If GAtr.FrmStatus = 1 Then
+        If statecombo.Text = String.Empty Then
+            MsgBox("Please Fill Country First !!!")
+            statecombo.Focus()
+        ElseIf districtcombo.Text = String.Empty Then
+            MsgBox("Please Fill State First !!!")
+            districtcombo.Focus()
+        ElseIf villagecombo.Text = String.Empty Then
+            MsgBox("Please Fill City First !!!")
+            villagecombo.Focus()
+        ElseIf Dcombo.Text = String.Empty Then
+            MsgBox("Please Fill Ministry First !!!")
+            Dcombo.Focus()
+        ElseIf GAtr.FrmStatus = 1 Then
             SettingATableAdapter.Update(CInt(statecombo.SelectedValue), CInt(districtcombo.SelectedValue), CInt(villagecombo.SelectedValue), CInt(Dcombo.SelectedValue), 1, 1)
             ' New letters and offices take their defaults from GlobAttributes.
             GAtr.Country = statecombo.SelectedValue

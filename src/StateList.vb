@@ -36,6 +36,11 @@ Public Class StateList
             Me.nametxt.Focus()
             Exit Sub
         End If
+        If Me.countrycombo.Text = String.Empty Then
+            MsgBox("Please Fill Country First !!!")
+            Me.countrycombo.Focus()
+            Exit Sub
+        End If
 
         If GAtr.FrmStatus = 0 Then
             GAtr.ID = Convert.ToInt32(StatesTableAdapter.InsertQuery(CInt(countrycombo.SelectedValue), Me.nametxt.Text, Me.infotxt.Text))

@@ -158,6 +158,31 @@ Public Class LocationTests
     End Sub
 
     <Fact>
+    Public Sub StateOrCityWithoutItsParentIsRefused()
+        Ui.Run(Sub()
+                   Dim name = Unique("State")
+                   Ui.MainWindow().State.PerformClick()
+                   Dim sl = Ui.Forms.StateList
+                   sl.NewToolStripButton.PerformClick()
+                   sl.countrycombo.SelectedIndex = -1
+                   sl.nametxt.Text = name
+                   sl.updatbtn.PerformClick()
+                   Assert.DoesNotContain(name, Names(sl.DataGridView1, 1))
+
+                   name = Unique("City")
+                   Ui.MainWindow().City.PerformClick()
+                   Dim cl = Ui.Forms.CityList
+                   cl.NewToolStripButton.PerformClick()
+                   cl.statecombo.SelectedIndex = -1
+                   cl.nametxt.Text = name
+                   cl.updatbtn.PerformClick()
+                   Assert.DoesNotContain(name, Names(cl.DataGridView1, 1))
+                   Assert.Equal({"Please Fill Country First !!!", "Please Fill State First !!!"}, Ui.Messages)
+                   Assert.True(Ui.Forms.MDIParent1.Visible)
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub CountryUsedByAStateIsNotDeleted()
         Ui.Run(Sub()
                    Dim name = Unique("Country")

@@ -60,6 +60,27 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
+    Public Sub SettingsRefuseACountryWithoutAState()
+        Ui.Run(Sub()
+                   Dim c As Integer = Sql("INSERT INTO Country (Name) VALUES (@p0); SELECT SCOPE_IDENTITY()", "Land " & Guid.NewGuid().ToString("N").Substring(0, 8))
+                   Dim saved = Function() {Sql("SELECT CountryID FROM SettingA WHERE ID = 1"), Sql("SELECT StateID FROM SettingA WHERE ID = 1"), Sql("SELECT CityID FROM SettingA WHERE ID = 1")}
+                   Dim before = saved()
+                   Dim blank As String = Nothing
+                   Ui.WhenModal(Sub(f)
+                                    Dim d = DirectCast(f, STools)
+                                    d.statecombo.SelectedValue = c
+                                    blank = d.districtcombo.Text
+                                    d.savebtn.PerformClick()
+                                    d.closebtn.PerformClick()
+                                End Sub)
+                   Ui.MainWindow().ToolStripMenuItem.PerformClick()
+                   Assert.Equal("", blank)
+                   Assert.Equal({"Please Fill State First !!!"}, Ui.Messages)
+                   Assert.Equal(before, saved())
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub SetUserChangesThePasswordForTheNextLogin()
         Ui.Run(Sub()
                    Dim main = Ui.MainWindow()

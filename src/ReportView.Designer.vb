@@ -35,14 +35,14 @@ Partial Class ReportView
         Me.PanelTop.Dock = System.Windows.Forms.DockStyle.Top
         Me.PanelTop.Location = New System.Drawing.Point(0, 0)
         Me.PanelTop.Name = "PanelTop"
-        Me.PanelTop.Size = New System.Drawing.Size(842, 40)
+        Me.PanelTop.Size = New System.Drawing.Size(842, 136)
         Me.PanelTop.TabIndex = 0
         '
         'closebtn
         '
         Me.closebtn.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.closebtn.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.closebtn.Location = New System.Drawing.Point(750, 7)
+        Me.closebtn.Location = New System.Drawing.Point(750, 103)
         Me.closebtn.Name = "closebtn"
         Me.closebtn.Size = New System.Drawing.Size(83, 27)
         Me.closebtn.TabIndex = 1
@@ -54,7 +54,7 @@ Partial Class ReportView
         Me.Label17.BackColor = System.Drawing.Color.Transparent
         Me.Label17.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label17.ForeColor = System.Drawing.Color.White
-        Me.Label17.Location = New System.Drawing.Point(8, 10)
+        Me.Label17.Location = New System.Drawing.Point(8, 106)
         Me.Label17.Name = "Label17"
         Me.Label17.Size = New System.Drawing.Size(60, 19)
         Me.Label17.TabIndex = 0
@@ -67,11 +67,11 @@ Partial Class ReportView
         Me.DataGridView1.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
         Me.DataGridView1.BackgroundColor = System.Drawing.Color.White
         Me.DataGridView1.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.DataGridView1.Location = New System.Drawing.Point(0, 40)
+        Me.DataGridView1.Location = New System.Drawing.Point(0, 136)
         Me.DataGridView1.Name = "DataGridView1"
         Me.DataGridView1.ReadOnly = True
         Me.DataGridView1.RowHeadersVisible = False
-        Me.DataGridView1.Size = New System.Drawing.Size(842, 476)
+        Me.DataGridView1.Size = New System.Drawing.Size(842, 380)
         Me.DataGridView1.TabIndex = 2
         '
         'ReportView

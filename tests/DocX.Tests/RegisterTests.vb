@@ -64,7 +64,10 @@ Public Class RegisterTests
                    Assert.Equal("Inward Register Report", r.Label17.Text)
                    Dim row = r.DataGridView1.Rows.Cast(Of DataGridViewRow)().Single(Function(x) x.Cells("ID").Value = id)
                    Assert.Equal({"IN-" & p.Tag, "Office " & p.Tag, "Ministry " & p.Tag}, {row.Cells("InwardNo").Value, row.Cells("OPName").Value, row.Cells("Name").Value})
+                   Dim menu = Ui.Forms.MDIParent1.MenuStrip
+                   Assert.True(r.closebtn.PointToScreen(System.Drawing.Point.Empty).Y >= menu.PointToScreen(New System.Drawing.Point(0, menu.Height)).Y)
                    r.closebtn.PerformClick()
+                   Assert.DoesNotContain(r, Ui.Forms.MDIParent1.SplitContainer1.Panel2.Controls.OfType(Of ReportView)())
                End Sub)
     End Sub
 

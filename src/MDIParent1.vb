@@ -160,7 +160,12 @@ Public Class MDIParent1
     'Website Click
     Private Sub weblinkToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles weblinkToolStripMenuItem.Click
         ' The address is handed to the shell, so it opens in the default browser.
-        System.Diagnostics.Process.Start("http://www.vendor-site.example/")
+        ' Mono 6.6 and later no longer hand an address to xdg-open, so on Unix it is started by name.
+        If Environment.OSVersion.Platform = PlatformID.Unix Then
+            System.Diagnostics.Process.Start("xdg-open", "http://www.vendor-site.example/")
+        Else
+            System.Diagnostics.Process.Start("http://www.vendor-site.example/")
+        End If
     End Sub
 
     'About Click

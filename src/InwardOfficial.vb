@@ -31,6 +31,7 @@ Public Class InwardOfficial
             FKStatesCountryBindingSource.DataMember = "FK_States_Country"
             FKCityStatesBindingSource.DataMember = String.Empty
             FKCityStatesBindingSource.DataMember = "FK_City_States"
+            ClsFunctions.BindCitiesToStates(FKStatesCountryBindingSource, FKCityStatesBindingSource)
         End If
 
         If GAtr.FrmStatus = 0 Then

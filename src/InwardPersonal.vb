@@ -35,6 +35,7 @@ Public Class InwardPersonal
             Me.FKStatesCountryBindingSource.DataMember = "FK_States_Country"
             Me.FKCityStatesBindingSource.DataMember = String.Empty
             Me.FKCityStatesBindingSource.DataMember = "FK_City_States"
+            ClsFunctions.BindCitiesToStates(FKStatesCountryBindingSource, FKCityStatesBindingSource)
         End If
 
         If GAtr.FrmStatus = 0 Then

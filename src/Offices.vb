@@ -11,6 +11,7 @@ Public Class Offices
         If DocXDataSet.Country.Rows.Count > 0 Then
             Me.FKStatesCountryBindingSource.DataMember = "FK_States_Country"
             Me.FKCityStatesBindingSource.DataMember = "FK_City_States"
+            ClsFunctions.BindCitiesToStates(FKStatesCountryBindingSource, FKCityStatesBindingSource)
         End If
         ' Sharing OfficeList's binding source means choosing a ministry here also moves that
         ' list's current row.

@@ -38,6 +38,7 @@ Public Class OutwardOfficial
             Me.FKStatesCountryBindingSource.DataMember = "FK_States_Country"
             Me.FKCityStatesBindingSource.DataMember = String.Empty
             Me.FKCityStatesBindingSource.DataMember = "FK_City_States"
+            ClsFunctions.BindCitiesToStates(FKStatesCountryBindingSource, FKCityStatesBindingSource)
         End If
 
         ' FrmStatus 0 means a new entry and 1 means editing GAtr.ID.

@@ -34,6 +34,7 @@ Public Class OutwardPersonal
             Me.FKStatesCountryBindingSource.DataMember = "FK_States_Country"
             Me.FKCityStatesBindingSource.DataMember = String.Empty
             Me.FKCityStatesBindingSource.DataMember = "FK_City_States"
+            ClsFunctions.BindCitiesToStates(FKStatesCountryBindingSource, FKCityStatesBindingSource)
         End If
         Me.TabControl1.SelectedIndex = 0
 

@@ -81,6 +81,35 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
+    Public Sub SettingsListTheStateAndCityOfACountryChosenAfterAnotherWithNoOrMoreStates()
+        Ui.Run(Sub()
+                   Dim u As String = Guid.NewGuid().ToString("N").Substring(0, 8)
+                   Dim bare As Integer = Sql("INSERT INTO Country (Name) VALUES (@p0); SELECT SCOPE_IDENTITY()", "Bare " & u)
+                   Dim two As Integer = Sql("INSERT INTO Country (Name) VALUES (@p0); SELECT SCOPE_IDENTITY()", "Two " & u)
+                   Sql("INSERT INTO States (CountryID, StatName) VALUES (@p0, @p1)", two, "First " & u)
+                   Dim second As Integer = Sql("INSERT INTO States (CountryID, StatName) VALUES (@p0, @p1); SELECT SCOPE_IDENTITY()", two, "Second " & u)
+                   Dim c As Integer = Sql("INSERT INTO Country (Name) VALUES (@p0); SELECT SCOPE_IDENTITY()", "Land " & u)
+                   Dim s As Integer = Sql("INSERT INTO States (CountryID, StatName) VALUES (@p0, @p1); SELECT SCOPE_IDENTITY()", c, "State " & u)
+                   Dim t As Integer = Sql("INSERT INTO City (StateID, Name) VALUES (@p0, @p1); SELECT SCOPE_IDENTITY()", s, "City " & u)
+                   Dim shown As New List(Of Object)
+                   Ui.WhenModal(Sub(f)
+                                    Dim d = DirectCast(f, STools)
+                                    ' From the second of two states, then from a country without states.
+                                    d.statecombo.SelectedValue = two
+                                    d.districtcombo.SelectedValue = second
+                                    d.statecombo.SelectedValue = c
+                                    shown.AddRange({d.districtcombo.SelectedValue, d.villagecombo.SelectedValue})
+                                    d.statecombo.SelectedValue = bare
+                                    d.statecombo.SelectedValue = c
+                                    shown.AddRange({d.districtcombo.SelectedValue, d.villagecombo.SelectedValue})
+                                    d.closebtn.PerformClick()
+                                End Sub)
+                   Ui.MainWindow().ToolStripMenuItem.PerformClick()
+                   Assert.Equal(New Object() {s, t, s, t}, shown)
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub SetUserChangesThePasswordForTheNextLogin()
         Ui.Run(Sub()
                    Dim main = Ui.MainWindow()

@@ -123,6 +123,13 @@ Public Class MDIParent1
         OutwardList.Show()
     End Sub
 
+    'Panel2 Control Added
+    Private Sub Panel2_ControlAdded(ByVal sender As Object, ByVal e As System.Windows.Forms.ControlEventArgs) Handles SplitContainer1.Panel2.ControlAdded
+        ' Controls.Add puts a hosted form behind the dashboard in the panel's control order, where
+        ' it goes once another hosted form closes; bring it to the front of that order.
+        If TypeOf e.Control Is Form Then e.Control.BringToFront()
+    End Sub
+
     'Form CLosed
     Private Sub MDIParent1_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         End

@@ -192,4 +192,15 @@ Public Class RegisterTests
                    Assert.Equal({official, personal}, Ids(Ui.Forms.OutwardList.DataGridView1))
                End Sub)
     End Sub
+
+    <Fact>
+    Public Sub RegisterIsBackInFrontOfTheDashboardWhenTheListOverItCloses()
+        Ui.Run(Sub()
+                   Dim m = Ui.MainWindow()
+                   m.InwardReg.PerformClick()
+                   m.Country.PerformClick()
+                   Ui.Forms.CountryList.ToolStripButton1.PerformClick()
+                   Assert.Same(Ui.Forms.InwardList, m.SplitContainer1.Panel2.GetChildAtPoint(m.LinkLabel9.Location))
+               End Sub)
+    End Sub
 End Class

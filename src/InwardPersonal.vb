@@ -147,13 +147,14 @@ Public Class InwardPersonal
         thread = New Thread(AddressOf countup)
         thread.Start()
 
+        Try
         If GAtr.FrmStatus = 0 Then
             Dim Fs As FileInfo = New FileInfo(STR)
             Dim FSize As Long = Fs.Length
 
             Using SStream As MemoryStream = New MemoryStream
-                Dim Fstream As FileStream = New FileStream(STR, FileMode.Open, FileAccess.Read)
-                Dim Br As BinaryReader = New BinaryReader(Fstream)
+                Using Fstream As FileStream = New FileStream(STR, FileMode.Open, FileAccess.Read)
+                Using Br As BinaryReader = New BinaryReader(Fstream)
 
                 ' The conversion to Integer throws OverflowException for files over 2,147,483,647
                 ' bytes. The returned ID is kept so later saves update this record.
@@ -162,6 +163,8 @@ Public Class InwardPersonal
 
                 Br.Close()
                 Fstream.Close()
+                End Using
+                End Using
             End Using
 
             ' Rebinding makes the list form show the saved row.
@@ -175,13 +178,15 @@ Public Class InwardPersonal
             Dim FSize As Long = Fs.Length
 
             Using SStream As MemoryStream = New MemoryStream
-                Dim Fstream As FileStream = New FileStream(STR, FileMode.Open, FileAccess.Read)
-                Dim Br As BinaryReader = New BinaryReader(Fstream)
+                Using Fstream As FileStream = New FileStream(STR, FileMode.Open, FileAccess.Read)
+                Using Br As BinaryReader = New BinaryReader(Fstream)
 
                 InwardList.InwardRegisterTableAdapter.UpdateQuery(DateTimePicker1.Value.Date, inwordtxt.Text.ToString, CType(postmediumcmb.SelectedValue, Nullable(Of Integer)), datepick.Value.Date, CType(posttypecmb.SelectedValue, Nullable(Of Integer)), infotxt.Text.ToString, String.Empty.ToString, pnaemtxt.Text.ToString, paddresstxt.Text.ToString, CType(citycombo.SelectedValue, Integer), phonetxt.Text.ToString, Br.ReadBytes(CType(FSize, Integer)), 2, CType(GAtr.ID, Integer), CType(GAtr.ID, Integer))
 
                 Br.Close()
                 Fstream.Close()
+                End Using
+                End Using
             End Using
 
             InwardList.BindingSource1.DataSource = InwardList.InwardRegisterTableAdapter.GetData
@@ -191,8 +196,10 @@ Public Class InwardPersonal
         ' After the first save the form is in edit mode, so pressing Save again updates this
         ' record instead of inserting a second one.
         GAtr.FrmStatus = 1
+        Finally
         thread.Abort()
         Me.UseWaitCursor = False
+        End Try
         TabControl1.SelectedIndex = 0
         If GAtr.GID = 0 Then
             MsgBox("Record Saved")
@@ -219,8 +226,8 @@ Public Class InwardPersonal
         If openDlg.ShowDialog() = DialogResult.OK Then
             ' STR changes only when a file is chosen.
             STR = openDlg.FileName
+            AxAcroPDF1.src = openDlg.FileName
         End If
-        AxAcroPDF1.src = openDlg.FileName
     End Sub
 
     Private Sub DeleteToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteToolStripButton.Click

@@ -142,8 +142,8 @@ Public Class OutwardOfficial
         If (fileDialog.ShowDialog() = DialogResult.OK) Then
             ' STR changes only when the user confirms a file, and Save refuses while it is empty.
             STR = fileDialog.FileName
+            AxAcroPDF1.src = fileDialog.FileName
         End If
-        AxAcroPDF1.src = fileDialog.FileName
     End Sub
 
     Private Sub DeleteToolStripButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles DeleteToolStripButton.Click
@@ -177,6 +177,7 @@ Public Class OutwardOfficial
             ' from that thread.
             thread = New System.Threading.Thread(AddressOf countup)
             thread.Start()
+            Try
             If GAtr.FrmStatus = 0 Then
                 Dim fileSize As Long
                 Dim myFileInfo As FileInfo
@@ -185,13 +186,15 @@ Public Class OutwardOfficial
                 ' bytes.
                 fileSize = myFileInfo.Length
                 Using XX As New MemoryStream
-                    Dim fileStream As System.IO.FileStream = New System.IO.FileStream(STR, FileMode.Open, FileAccess.Read)
-                    Dim br1 As System.IO.BinaryReader = New System.IO.BinaryReader(fileStream)
+                    Using fileStream As System.IO.FileStream = New System.IO.FileStream(STR, FileMode.Open, FileAccess.Read)
+                    Using br1 As System.IO.BinaryReader = New System.IO.BinaryReader(fileStream)
 
                     GAtr.ID = Convert.ToInt32(OutwardList.OutwardRegisterTableAdapter.InsertQuery(DateTimePicker1.Value.Date, outwordtxt.Text.ToString, postmediumcmb.SelectedValue, datepick.Value.Date, docnotxt.Text.ToString, posttypecmb.SelectedValue, infotxt.Text.ToString, officecombo.SelectedValue, String.Empty.ToString, String.Empty.ToString, citycombo.SelectedValue, String.Empty.ToString, br1.ReadBytes(CInt(fileSize)), 1))
                     PID.Text = GAtr.ID
                     br1.Close()
                     fileStream.Close()
+                    End Using
+                    End Using
 
                 End Using
                 OutwardList.BindingSource1.DataSource = OutwardList.OutwardRegisterTableAdapter.GetData()
@@ -203,12 +206,14 @@ Public Class OutwardOfficial
                 myFileInfo = New FileInfo(STR)
                 fileSize = myFileInfo.Length
                 Using XX As New MemoryStream
-                    Dim fileStream As System.IO.FileStream = New System.IO.FileStream(STR, FileMode.Open, FileAccess.Read)
-                    Dim br1 As System.IO.BinaryReader = New System.IO.BinaryReader(fileStream)
+                    Using fileStream As System.IO.FileStream = New System.IO.FileStream(STR, FileMode.Open, FileAccess.Read)
+                    Using br1 As System.IO.BinaryReader = New System.IO.BinaryReader(fileStream)
 
                     OutwardList.OutwardRegisterTableAdapter.Update(DateTimePicker1.Value.Date, outwordtxt.Text.ToString, postmediumcmb.SelectedValue, datepick.Value.Date, docnotxt.Text.ToString, posttypecmb.SelectedValue, infotxt.Text.ToString, officecombo.SelectedValue, String.Empty.ToString, String.Empty.ToString, citycombo.SelectedValue, String.Empty.ToString, br1.ReadBytes(CInt(fileSize)), 1, GAtr.ID, GAtr.ID)
                     br1.Close()
                     fileStream.Close()
+                    End Using
+                    End Using
 
                 End Using
                 OutwardList.BindingSource1.DataSource = OutwardList.OutwardRegisterTableAdapter.GetData()
@@ -217,8 +222,10 @@ Public Class OutwardOfficial
             ' After the first save the form switches to edit mode, so pressing Save again updates
             ' the same GAtr.ID instead of inserting a duplicate.
             GAtr.FrmStatus = 1
+            Finally
             thread.Abort()
             Me.UseWaitCursor = False
+            End Try
             TabControl1.SelectedIndex = 0
             If GAtr.GID = 0 Then
                 MsgBox("Record Saved")

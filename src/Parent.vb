@@ -207,13 +207,14 @@ Public Class Parent
             ' Menu 1 is the root, so only its direct children are listed. If the connection
             ' cannot be opened, the result is just InitMenu's empty string.
             myCommand.Parameters.Add("@prmMenu", SqlDbType.Int).Value = 1
-            Dim rst As SqlDataReader = myCommand.ExecuteReader
+            Using rst As SqlDataReader = myCommand.ExecuteReader
             While rst.Read
                 ' Column 0 becomes the link id, for example 12 gives
                 ' href="index.aspx?d=7&menu=12".
                 pnlHtml += AddItem(rst.Item("ImgFile"), rst.Item("Title"), rst.Item(0))
             End While
             rst.Close()
+            End Using
 
             pnlHtml += "<div class=""clear""></div>"
 

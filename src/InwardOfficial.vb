@@ -144,18 +144,21 @@ Public Class InwardOfficial
         Else
             thread = New System.Threading.Thread(AddressOf Me.countup)
             thread.Start()
+            Try
             If GAtr.FrmStatus = 0 Then
                 Dim FinfoO As New FileInfo(STR)
                 Dim numBytesO As Long = FinfoO.Length
                 Using MemStreamO As New MemoryStream
-                    Dim FSO As New FileStream(STR, FileMode.Open, FileAccess.Read)
-                    Dim BRO As New BinaryReader(FSO)
+                    Using FSO As New FileStream(STR, FileMode.Open, FileAccess.Read)
+                    Using BRO As New BinaryReader(FSO)
                     ' The insert returns the new ID, which PID shows. The CType to Integer throws
                     ' OverflowException for files over Integer.MaxValue bytes.
                     GAtr.ID = Convert.ToInt32(InwardList.InwardRegisterTableAdapter.InsertQuery(DateTimePicker1.Value.Date, inwordtxt.Text.ToString, postmediumcmb.SelectedValue, datepick.Value.Date, posttypecmb.SelectedValue, infotxt.Text.ToString, outwordtxt.Text.ToString, officecombo.SelectedValue, String.Empty.ToString, String.Empty.ToString, citycombo.SelectedValue, String.Empty.ToString, BRO.ReadBytes(CType(numBytesO, Integer)), 1))
                     PID.Text = GAtr.ID
                     BRO.Close()
                     FSO.Close()
+                    End Using
+                    End Using
                 End Using
                 InwardList.BindingSource1.DataSource = InwardList.InwardRegisterTableAdapter.GetData()
                 GAtr.GID = 0
@@ -164,13 +167,15 @@ Public Class InwardOfficial
                 Dim FinfoO As New FileInfo(STR)
                 Dim numBytesO As Long = FinfoO.Length
                 Using MemStreamO As New MemoryStream
-                    Dim FSO As New FileStream(STR, FileMode.Open, FileAccess.Read)
-                    Dim BRO As New BinaryReader(FSO)
+                    Using FSO As New FileStream(STR, FileMode.Open, FileAccess.Read)
+                    Using BRO As New BinaryReader(FSO)
 
                     InwardList.InwardRegisterTableAdapter.Update(DateTimePicker1.Value.Date, inwordtxt.Text.ToString, postmediumcmb.SelectedValue, datepick.Value.Date, posttypecmb.SelectedValue, infotxt.Text.ToString, outwordtxt.Text.ToString, officecombo.SelectedValue, String.Empty.ToString, String.Empty.ToString, citycombo.SelectedValue, String.Empty.ToString, BRO.ReadBytes(CType(numBytesO, Integer)), 1, GAtr.ID, GAtr.ID)
 
                     BRO.Close()
                     FSO.Close()
+                    End Using
+                    End Using
                 End Using
                 InwardList.BindingSource1.DataSource = InwardList.InwardRegisterTableAdapter.GetData()
                 GAtr.GID = 1
@@ -178,8 +183,10 @@ Public Class InwardOfficial
             ' After any save the form is in update mode, so pressing Save again updates the row
             ' whose ID was just stored in GAtr.ID instead of inserting a second one.
             GAtr.FrmStatus = 1
+            Finally
             thread.Abort()
             Me.UseWaitCursor = False
+            End Try
             TabControl1.SelectedIndex = 0
 
             If GAtr.GID = 0 Then
@@ -212,8 +219,8 @@ Public Class InwardOfficial
 
         If file.ShowDialog() = DialogResult.OK Then
             STR = file.FileName
+            AxAcroPDF1.src = file.FileName
         End If
-        AxAcroPDF1.src = file.FileName
 
 
     End Sub

@@ -153,6 +153,7 @@ Public Class OutwardPersonal
         thread = New System.Threading.Thread(AddressOf countup)
         thread.Start()
 
+        Try
         '**************************************** rec Save
         If GAtr.FrmStatus = 0 Then
             Dim _FileInfo As System.IO.FileInfo
@@ -166,6 +167,7 @@ Public Class OutwardPersonal
                 ' The whole file is read into the record's binary column, _NumBytes bytes long.
                 _FileStream = New System.IO.FileStream(Me.STR, System.IO.FileMode.Open, System.IO.FileAccess.Read)
                 _BinaryReader = New System.IO.BinaryReader(_FileStream)
+                Using _FileStream
                 GAtr.ID = Convert.ToInt32(OutwardList.OutwardRegisterTableAdapter.InsertPersonal(Me.DateTimePicker1.Value.Date, Me.Outwordtxt.Text.ToString, Me.postmediumcmb.SelectedValue, Me.datepick.Value.Date, Me.docnotxt.Text.ToString, Me.posttypecmb.SelectedValue, Me.infotxt.Text.ToString, Me.pnaemtxt.Text.ToString, Me.paddresstxt.Text.ToString, CType(Me.citycombo.SelectedValue, Integer), Me.phonetxt.Text.ToString, _BinaryReader.ReadBytes(_NumBytes), 2))
 
                 ' GAtr.ID now holds the new key. FrmStatus is set to 1 below, so a later Save
@@ -173,6 +175,7 @@ Public Class OutwardPersonal
                 Me.PID.Text = GAtr.ID
                 _BinaryReader.Close()
                 _FileStream.Close()
+                End Using
             End Using
             ' Rebinding reloads the register so the list form shows the change.
             OutwardList.BindingSource1.DataSource = OutwardList.OutwardRegisterTableAdapter.GetData
@@ -197,11 +200,13 @@ Public Class OutwardPersonal
 
                 _FileStream = New System.IO.FileStream(Me.STR, System.IO.FileMode.Open, System.IO.FileAccess.Read)
                 _BinaryReader = New System.IO.BinaryReader(_FileStream)
+                Using _FileStream
                 OutwardList.OutwardRegisterTableAdapter.UpdateQuery(Me.DateTimePicker1.Value.Date, Me.Outwordtxt.Text.ToString, Me.postmediumcmb.SelectedValue, Me.datepick.Value.Date, Me.docnotxt.Text.ToString, Me.posttypecmb.SelectedValue, Me.infotxt.Text.ToString, Me.pnaemtxt.Text.ToString, Me.paddresstxt.Text.ToString, CType(Me.citycombo.SelectedValue, Integer), Me.phonetxt.Text.ToString, _BinaryReader.ReadBytes(_NumBytes), 2, CType(GAtr.ID, Integer), CType(GAtr.ID, Integer))
 
 
                 _BinaryReader.Close()
                 _FileStream.Close()
+                End Using
             End Using
             OutwardList.BindingSource1.DataSource = OutwardList.OutwardRegisterTableAdapter.GetData
             GAtr.GID = 1
@@ -209,8 +214,10 @@ Public Class OutwardPersonal
         '************************   Rec Update
 
         GAtr.FrmStatus = 1
+        Finally
         thread.Abort()
         Me.UseWaitCursor = False
+        End Try
         Me.TabControl1.SelectedIndex = 0
 
         If GAtr.GID = 0 Then
@@ -243,8 +250,8 @@ Public Class OutwardPersonal
         If FBR.ShowDialog() = Windows.Forms.DialogResult.OK Then
             ' STR changes only on OK, so cancelling keeps the earlier attachment for saving.
             Me.STR = FBR.FileName
+            AxAcroPDF1.src = FBR.FileName
         End If
-        AxAcroPDF1.src = FBR.FileName
     End Sub
 
     Private Sub DeleteToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteToolStripButton.Click

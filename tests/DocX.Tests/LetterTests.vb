@@ -414,4 +414,79 @@ Public Class LetterTests
                End Sub)
         Assert.Equal(0, Place.Scalar("SELECT COUNT(*) FROM OutwardRegister WHERE OutwardNo = @p0", "OUT-" & p.Tag))
     End Sub
+
+    <Fact>
+    Public Sub LetterWhoseAttachmentIsGoneIsNotSavedAndLeavesNoProgressWindow()
+        Dim p As New Place
+        Ui.Run(Sub()
+                   Modal(Of InwardOfficial)(Sub() Ui.MainWindow().InOfficialPost.PerformClick(),
+                       Sub(d)
+                           d.inwordtxt.Text = "IN-" & p.Tag
+                           d.infotxt.Text = "Subject " & p.Tag
+                           d.statecmb.SelectedValue = p.Country
+                           d.distcombo.SelectedValue = p.State
+                           d.citycombo.SelectedValue = p.City
+                           d.Departmentcmb.SelectedValue = p.Ministry
+                           d.Button1.PerformClick()
+                           SaveFailsWithoutItsFile(d, d.NewToolStripButton, d.AxAcroPDF1, d.Button3)
+                       End Sub)
+                   Modal(Of InwardPersonal)(Sub() Ui.MainWindow().InPersonalPost.PerformClick(),
+                       Sub(d)
+                           d.inwordtxt.Text = "IN-" & p.Tag
+                           d.infotxt.Text = "Subject " & p.Tag
+                           d.pnaemtxt.Text = "Person " & p.Tag
+                           d.statecmb.SelectedValue = p.Country
+                           d.distcombo.SelectedValue = p.State
+                           d.citycombo.SelectedValue = p.City
+                           SaveFailsWithoutItsFile(d, d.NewToolStripButton, d.AxAcroPDF1, d.Button3)
+                       End Sub)
+                   Modal(Of OutwardOfficial)(Sub() Ui.MainWindow().OutOfficialPost.PerformClick(),
+                       Sub(d)
+                           d.outwordtxt.Text = "OUT-" & p.Tag
+                           d.infotxt.Text = "Subject " & p.Tag
+                           d.statecmb.SelectedValue = p.Country
+                           d.distcombo.SelectedValue = p.State
+                           d.citycombo.SelectedValue = p.City
+                           d.Departmentcmb.SelectedValue = p.Ministry
+                           d.Button1.PerformClick()
+                           SaveFailsWithoutItsFile(d, d.NewToolStripButton, d.AxAcroPDF1, d.btnsave)
+                       End Sub)
+                   Modal(Of OutwardPersonal)(Sub() Ui.MainWindow().OutPersonalPost.PerformClick(),
+                       Sub(d)
+                           d.Outwordtxt.Text = "OUT-" & p.Tag
+                           d.infotxt.Text = "Subject " & p.Tag
+                           d.pnaemtxt.Text = "Person " & p.Tag
+                           d.statecmb.SelectedValue = p.Country
+                           d.distcombo.SelectedValue = p.State
+                           d.citycombo.SelectedValue = p.City
+                           SaveFailsWithoutItsFile(d, d.NewToolStripButton, d.AxAcroPDF1, d.Button3)
+                       End Sub)
+                   Assert.Empty(Ui.Messages)
+               End Sub)
+        Assert.Equal(0, Place.Scalar("SELECT COUNT(*) FROM InwardRegister WHERE InwardNo = @p0", "IN-" & p.Tag))
+        Assert.Equal(0, Place.Scalar("SELECT COUNT(*) FROM OutwardRegister WHERE OutwardNo = @p0", "OUT-" & p.Tag))
+    End Sub
+
+    ''' <summary>
+    ''' Attaches a PDF and cancels a second pick, which keeps it shown; then the file goes away and
+    ''' Save fails, taking the progress window with it.
+    ''' </summary>
+    Private Shared Sub SaveFailsWithoutItsFile(ByVal d As Form, ByVal attach As ToolStripItem, ByVal viewer As AxAcroPDFLib.AxAcroPDF, ByVal save As Button)
+        Dim pdf As String = Place.Pdf("gone")
+        Dialogs.Attach(attach, pdf)
+        Ui.WhenModal(Sub(f)
+                         f.Owner = Nothing
+                         f.Close()
+                     End Sub)
+        attach.PerformClick()
+        Assert.Equal("%PDF-1.4 gone", Shown(viewer))
+        File.Delete(pdf)
+        Assert.Throws(Of FileNotFoundException)(Sub() save.PerformClick())
+        Dim until As Date = Now.AddSeconds(1.5)
+        Do While Now < until
+            Application.DoEvents()
+            Threading.Thread.Sleep(50)
+        Loop
+        Assert.DoesNotContain(Application.OpenForms.Cast(Of Form)(), Function(f) TypeOf f Is Progress AndAlso f.Visible)
+    End Sub
 End Class

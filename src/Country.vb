@@ -1,6 +1,6 @@
 Public Class Country
     Private GAtr As New GlobAttributes
-    Private Sub States_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Country_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If GAtr.FrmStatus = 0 Then
             Me.PID.Text = String.Empty
             Me.nametxt.Text = String.Empty

@@ -1,9 +1,9 @@
 Public NotInheritable Class Login
     Dim GAtr As New GlobAttributes()
-    Private Sub Zlog_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub Login_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         End
     End Sub
-    Private Sub ZSetper_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Login_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.LoginTableAdapter.Fill(Me.DocXDataSet.Login)
         Dim row As DataRow
         row = Me.DocXDataSet.Login.Rows.Find(1)

@@ -148,17 +148,15 @@ Public Class InwardOfficial
             If GAtr.FrmStatus = 0 Then
                 Dim FinfoO As New FileInfo(STR)
                 Dim numBytesO As Long = FinfoO.Length
-                Using MemStreamO As New MemoryStream
-                    Using FSO As New FileStream(STR, FileMode.Open, FileAccess.Read)
-                    Using BRO As New BinaryReader(FSO)
-                    ' The insert returns the new ID, which PID shows. The CType to Integer throws
-                    ' OverflowException for files over Integer.MaxValue bytes.
-                    GAtr.ID = Convert.ToInt32(InwardList.InwardRegisterTableAdapter.InsertQuery(DateTimePicker1.Value.Date, inwordtxt.Text.ToString, postmediumcmb.SelectedValue, datepick.Value.Date, posttypecmb.SelectedValue, infotxt.Text.ToString, outwordtxt.Text.ToString, officecombo.SelectedValue, String.Empty.ToString, String.Empty.ToString, citycombo.SelectedValue, String.Empty.ToString, BRO.ReadBytes(CType(numBytesO, Integer)), 1))
-                    PID.Text = GAtr.ID
-                    BRO.Close()
-                    FSO.Close()
-                    End Using
-                    End Using
+                Using FSO As New FileStream(STR, FileMode.Open, FileAccess.Read)
+                Using BRO As New BinaryReader(FSO)
+                ' The insert returns the new ID, which PID shows. The CType to Integer throws
+                ' OverflowException for files over Integer.MaxValue bytes.
+                GAtr.ID = Convert.ToInt32(InwardList.InwardRegisterTableAdapter.InsertQuery(DateTimePicker1.Value.Date, inwordtxt.Text.ToString, postmediumcmb.SelectedValue, datepick.Value.Date, posttypecmb.SelectedValue, infotxt.Text.ToString, outwordtxt.Text.ToString, officecombo.SelectedValue, String.Empty.ToString, String.Empty.ToString, citycombo.SelectedValue, String.Empty.ToString, BRO.ReadBytes(CType(numBytesO, Integer)), 1))
+                PID.Text = GAtr.ID
+                BRO.Close()
+                FSO.Close()
+                End Using
                 End Using
                 InwardList.BindingSource1.DataSource = InwardList.InwardRegisterTableAdapter.GetData()
                 GAtr.GID = 0
@@ -166,16 +164,14 @@ Public Class InwardOfficial
             If GAtr.FrmStatus = 1 Then
                 Dim FinfoO As New FileInfo(STR)
                 Dim numBytesO As Long = FinfoO.Length
-                Using MemStreamO As New MemoryStream
-                    Using FSO As New FileStream(STR, FileMode.Open, FileAccess.Read)
-                    Using BRO As New BinaryReader(FSO)
+                Using FSO As New FileStream(STR, FileMode.Open, FileAccess.Read)
+                Using BRO As New BinaryReader(FSO)
 
-                    InwardList.InwardRegisterTableAdapter.Update(DateTimePicker1.Value.Date, inwordtxt.Text.ToString, postmediumcmb.SelectedValue, datepick.Value.Date, posttypecmb.SelectedValue, infotxt.Text.ToString, outwordtxt.Text.ToString, officecombo.SelectedValue, String.Empty.ToString, String.Empty.ToString, citycombo.SelectedValue, String.Empty.ToString, BRO.ReadBytes(CType(numBytesO, Integer)), 1, GAtr.ID, GAtr.ID)
+                InwardList.InwardRegisterTableAdapter.Update(DateTimePicker1.Value.Date, inwordtxt.Text.ToString, postmediumcmb.SelectedValue, datepick.Value.Date, posttypecmb.SelectedValue, infotxt.Text.ToString, outwordtxt.Text.ToString, officecombo.SelectedValue, String.Empty.ToString, String.Empty.ToString, citycombo.SelectedValue, String.Empty.ToString, BRO.ReadBytes(CType(numBytesO, Integer)), 1, GAtr.ID, GAtr.ID)
 
-                    BRO.Close()
-                    FSO.Close()
-                    End Using
-                    End Using
+                BRO.Close()
+                FSO.Close()
+                End Using
                 End Using
                 InwardList.BindingSource1.DataSource = InwardList.InwardRegisterTableAdapter.GetData()
                 GAtr.GID = 1

@@ -152,19 +152,17 @@ Public Class InwardPersonal
             Dim Fs As FileInfo = New FileInfo(STR)
             Dim FSize As Long = Fs.Length
 
-            Using SStream As MemoryStream = New MemoryStream
-                Using Fstream As FileStream = New FileStream(STR, FileMode.Open, FileAccess.Read)
-                Using Br As BinaryReader = New BinaryReader(Fstream)
+            Using Fstream As FileStream = New FileStream(STR, FileMode.Open, FileAccess.Read)
+            Using Br As BinaryReader = New BinaryReader(Fstream)
 
-                ' The conversion to Integer throws OverflowException for files over 2,147,483,647
-                ' bytes. The returned ID is kept so later saves update this record.
-                GAtr.ID = Convert.ToInt32(InwardList.InwardRegisterTableAdapter.Insertpersonal(DateTimePicker1.Value.Date, inwordtxt.Text.ToString, CType(postmediumcmb.SelectedValue, Nullable(Of Integer)), datepick.Value.Date, CType(posttypecmb.SelectedValue, Nullable(Of Integer)), infotxt.Text.ToString, String.Empty.ToString, pnaemtxt.Text.ToString, paddresstxt.Text.ToString, CType(citycombo.SelectedValue, Integer), phonetxt.Text.ToString, Br.ReadBytes(CType(FSize, Integer)), 2))
-                PID.Text = CType(GAtr.ID, String)
+            ' The conversion to Integer throws OverflowException for files over 2,147,483,647
+            ' bytes. The returned ID is kept so later saves update this record.
+            GAtr.ID = Convert.ToInt32(InwardList.InwardRegisterTableAdapter.Insertpersonal(DateTimePicker1.Value.Date, inwordtxt.Text.ToString, CType(postmediumcmb.SelectedValue, Nullable(Of Integer)), datepick.Value.Date, CType(posttypecmb.SelectedValue, Nullable(Of Integer)), infotxt.Text.ToString, String.Empty.ToString, pnaemtxt.Text.ToString, paddresstxt.Text.ToString, CType(citycombo.SelectedValue, Integer), phonetxt.Text.ToString, Br.ReadBytes(CType(FSize, Integer)), 2))
+            PID.Text = CType(GAtr.ID, String)
 
-                Br.Close()
-                Fstream.Close()
-                End Using
-                End Using
+            Br.Close()
+            Fstream.Close()
+            End Using
             End Using
 
             ' Rebinding makes the list form show the saved row.
@@ -177,16 +175,14 @@ Public Class InwardPersonal
             Dim Fs As FileInfo = New FileInfo(STR)
             Dim FSize As Long = Fs.Length
 
-            Using SStream As MemoryStream = New MemoryStream
-                Using Fstream As FileStream = New FileStream(STR, FileMode.Open, FileAccess.Read)
-                Using Br As BinaryReader = New BinaryReader(Fstream)
+            Using Fstream As FileStream = New FileStream(STR, FileMode.Open, FileAccess.Read)
+            Using Br As BinaryReader = New BinaryReader(Fstream)
 
-                InwardList.InwardRegisterTableAdapter.UpdateQuery(DateTimePicker1.Value.Date, inwordtxt.Text.ToString, CType(postmediumcmb.SelectedValue, Nullable(Of Integer)), datepick.Value.Date, CType(posttypecmb.SelectedValue, Nullable(Of Integer)), infotxt.Text.ToString, String.Empty.ToString, pnaemtxt.Text.ToString, paddresstxt.Text.ToString, CType(citycombo.SelectedValue, Integer), phonetxt.Text.ToString, Br.ReadBytes(CType(FSize, Integer)), 2, CType(GAtr.ID, Integer), CType(GAtr.ID, Integer))
+            InwardList.InwardRegisterTableAdapter.UpdateQuery(DateTimePicker1.Value.Date, inwordtxt.Text.ToString, CType(postmediumcmb.SelectedValue, Nullable(Of Integer)), datepick.Value.Date, CType(posttypecmb.SelectedValue, Nullable(Of Integer)), infotxt.Text.ToString, String.Empty.ToString, pnaemtxt.Text.ToString, paddresstxt.Text.ToString, CType(citycombo.SelectedValue, Integer), phonetxt.Text.ToString, Br.ReadBytes(CType(FSize, Integer)), 2, CType(GAtr.ID, Integer), CType(GAtr.ID, Integer))
 
-                Br.Close()
-                Fstream.Close()
-                End Using
-                End Using
+            Br.Close()
+            Fstream.Close()
+            End Using
             End Using
 
             InwardList.BindingSource1.DataSource = InwardList.InwardRegisterTableAdapter.GetData

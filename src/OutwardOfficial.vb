@@ -185,18 +185,16 @@ Public Class OutwardOfficial
                 ' CInt on the length throws OverflowException for files larger than 2,147,483,647
                 ' bytes.
                 fileSize = myFileInfo.Length
-                Using XX As New MemoryStream
-                    Using fileStream As System.IO.FileStream = New System.IO.FileStream(STR, FileMode.Open, FileAccess.Read)
-                    Using br1 As System.IO.BinaryReader = New System.IO.BinaryReader(fileStream)
+                Using fileStream As System.IO.FileStream = New System.IO.FileStream(STR, FileMode.Open, FileAccess.Read)
+                Using br1 As System.IO.BinaryReader = New System.IO.BinaryReader(fileStream)
 
-                    GAtr.ID = Convert.ToInt32(OutwardList.OutwardRegisterTableAdapter.InsertQuery(DateTimePicker1.Value.Date, outwordtxt.Text.ToString, postmediumcmb.SelectedValue, datepick.Value.Date, docnotxt.Text.ToString, posttypecmb.SelectedValue, infotxt.Text.ToString, officecombo.SelectedValue, String.Empty.ToString, String.Empty.ToString, citycombo.SelectedValue, String.Empty.ToString, br1.ReadBytes(CInt(fileSize)), 1))
-                    PID.Text = GAtr.ID
-                    br1.Close()
-                    fileStream.Close()
-                    End Using
-                    End Using
-
+                GAtr.ID = Convert.ToInt32(OutwardList.OutwardRegisterTableAdapter.InsertQuery(DateTimePicker1.Value.Date, outwordtxt.Text.ToString, postmediumcmb.SelectedValue, datepick.Value.Date, docnotxt.Text.ToString, posttypecmb.SelectedValue, infotxt.Text.ToString, officecombo.SelectedValue, String.Empty.ToString, String.Empty.ToString, citycombo.SelectedValue, String.Empty.ToString, br1.ReadBytes(CInt(fileSize)), 1))
+                PID.Text = GAtr.ID
+                br1.Close()
+                fileStream.Close()
                 End Using
+                End Using
+
                 OutwardList.BindingSource1.DataSource = OutwardList.OutwardRegisterTableAdapter.GetData()
                 GAtr.GID = 0
             End If
@@ -205,17 +203,15 @@ Public Class OutwardOfficial
                 Dim myFileInfo As FileInfo
                 myFileInfo = New FileInfo(STR)
                 fileSize = myFileInfo.Length
-                Using XX As New MemoryStream
-                    Using fileStream As System.IO.FileStream = New System.IO.FileStream(STR, FileMode.Open, FileAccess.Read)
-                    Using br1 As System.IO.BinaryReader = New System.IO.BinaryReader(fileStream)
+                Using fileStream As System.IO.FileStream = New System.IO.FileStream(STR, FileMode.Open, FileAccess.Read)
+                Using br1 As System.IO.BinaryReader = New System.IO.BinaryReader(fileStream)
 
-                    OutwardList.OutwardRegisterTableAdapter.Update(DateTimePicker1.Value.Date, outwordtxt.Text.ToString, postmediumcmb.SelectedValue, datepick.Value.Date, docnotxt.Text.ToString, posttypecmb.SelectedValue, infotxt.Text.ToString, officecombo.SelectedValue, String.Empty.ToString, String.Empty.ToString, citycombo.SelectedValue, String.Empty.ToString, br1.ReadBytes(CInt(fileSize)), 1, GAtr.ID, GAtr.ID)
-                    br1.Close()
-                    fileStream.Close()
-                    End Using
-                    End Using
-
+                OutwardList.OutwardRegisterTableAdapter.Update(DateTimePicker1.Value.Date, outwordtxt.Text.ToString, postmediumcmb.SelectedValue, datepick.Value.Date, docnotxt.Text.ToString, posttypecmb.SelectedValue, infotxt.Text.ToString, officecombo.SelectedValue, String.Empty.ToString, String.Empty.ToString, citycombo.SelectedValue, String.Empty.ToString, br1.ReadBytes(CInt(fileSize)), 1, GAtr.ID, GAtr.ID)
+                br1.Close()
+                fileStream.Close()
                 End Using
+                End Using
+
                 OutwardList.BindingSource1.DataSource = OutwardList.OutwardRegisterTableAdapter.GetData()
                 GAtr.GID = 1
             End If

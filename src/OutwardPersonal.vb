@@ -163,19 +163,17 @@ Public Class OutwardPersonal
             _FileInfo = New System.IO.FileInfo(Me.STR)
 
             _NumBytes = _FileInfo.Length
-            Using _MemoryStream As New System.IO.MemoryStream()
-                ' The whole file is read into the record's binary column, _NumBytes bytes long.
-                _FileStream = New System.IO.FileStream(Me.STR, System.IO.FileMode.Open, System.IO.FileAccess.Read)
-                _BinaryReader = New System.IO.BinaryReader(_FileStream)
-                Using _FileStream
-                GAtr.ID = Convert.ToInt32(OutwardList.OutwardRegisterTableAdapter.InsertPersonal(Me.DateTimePicker1.Value.Date, Me.Outwordtxt.Text.ToString, Me.postmediumcmb.SelectedValue, Me.datepick.Value.Date, Me.docnotxt.Text.ToString, Me.posttypecmb.SelectedValue, Me.infotxt.Text.ToString, Me.pnaemtxt.Text.ToString, Me.paddresstxt.Text.ToString, CType(Me.citycombo.SelectedValue, Integer), Me.phonetxt.Text.ToString, _BinaryReader.ReadBytes(_NumBytes), 2))
+            ' The whole file is read into the record's binary column, _NumBytes bytes long.
+            _FileStream = New System.IO.FileStream(Me.STR, System.IO.FileMode.Open, System.IO.FileAccess.Read)
+            _BinaryReader = New System.IO.BinaryReader(_FileStream)
+            Using _FileStream
+            GAtr.ID = Convert.ToInt32(OutwardList.OutwardRegisterTableAdapter.InsertPersonal(Me.DateTimePicker1.Value.Date, Me.Outwordtxt.Text.ToString, Me.postmediumcmb.SelectedValue, Me.datepick.Value.Date, Me.docnotxt.Text.ToString, Me.posttypecmb.SelectedValue, Me.infotxt.Text.ToString, Me.pnaemtxt.Text.ToString, Me.paddresstxt.Text.ToString, CType(Me.citycombo.SelectedValue, Integer), Me.phonetxt.Text.ToString, _BinaryReader.ReadBytes(_NumBytes), 2))
 
-                ' GAtr.ID now holds the new key. FrmStatus is set to 1 below, so a later Save
-                ' updates this record instead of inserting another.
-                Me.PID.Text = GAtr.ID
-                _BinaryReader.Close()
-                _FileStream.Close()
-                End Using
+            ' GAtr.ID now holds the new key. FrmStatus is set to 1 below, so a later Save
+            ' updates this record instead of inserting another.
+            Me.PID.Text = GAtr.ID
+            _BinaryReader.Close()
+            _FileStream.Close()
             End Using
             ' Rebinding reloads the register so the list form shows the change.
             OutwardList.BindingSource1.DataSource = OutwardList.OutwardRegisterTableAdapter.GetData
@@ -196,17 +194,14 @@ Public Class OutwardPersonal
 
             _NumBytes = _FileInfo.Length
 
-            Using _MemoryStream As New System.IO.MemoryStream()
-
-                _FileStream = New System.IO.FileStream(Me.STR, System.IO.FileMode.Open, System.IO.FileAccess.Read)
-                _BinaryReader = New System.IO.BinaryReader(_FileStream)
-                Using _FileStream
-                OutwardList.OutwardRegisterTableAdapter.UpdateQuery(Me.DateTimePicker1.Value.Date, Me.Outwordtxt.Text.ToString, Me.postmediumcmb.SelectedValue, Me.datepick.Value.Date, Me.docnotxt.Text.ToString, Me.posttypecmb.SelectedValue, Me.infotxt.Text.ToString, Me.pnaemtxt.Text.ToString, Me.paddresstxt.Text.ToString, CType(Me.citycombo.SelectedValue, Integer), Me.phonetxt.Text.ToString, _BinaryReader.ReadBytes(_NumBytes), 2, CType(GAtr.ID, Integer), CType(GAtr.ID, Integer))
+            _FileStream = New System.IO.FileStream(Me.STR, System.IO.FileMode.Open, System.IO.FileAccess.Read)
+            _BinaryReader = New System.IO.BinaryReader(_FileStream)
+            Using _FileStream
+            OutwardList.OutwardRegisterTableAdapter.UpdateQuery(Me.DateTimePicker1.Value.Date, Me.Outwordtxt.Text.ToString, Me.postmediumcmb.SelectedValue, Me.datepick.Value.Date, Me.docnotxt.Text.ToString, Me.posttypecmb.SelectedValue, Me.infotxt.Text.ToString, Me.pnaemtxt.Text.ToString, Me.paddresstxt.Text.ToString, CType(Me.citycombo.SelectedValue, Integer), Me.phonetxt.Text.ToString, _BinaryReader.ReadBytes(_NumBytes), 2, CType(GAtr.ID, Integer), CType(GAtr.ID, Integer))
 
 
-                _BinaryReader.Close()
-                _FileStream.Close()
-                End Using
+            _BinaryReader.Close()
+            _FileStream.Close()
             End Using
             OutwardList.BindingSource1.DataSource = OutwardList.OutwardRegisterTableAdapter.GetData
             GAtr.GID = 1

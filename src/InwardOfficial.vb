@@ -154,8 +154,6 @@ Public Class InwardOfficial
                 ' OverflowException for files over Integer.MaxValue bytes.
                 GAtr.ID = Convert.ToInt32(InwardList.InwardRegisterTableAdapter.InsertQuery(DateTimePicker1.Value.Date, inwordtxt.Text.ToString, postmediumcmb.SelectedValue, datepick.Value.Date, posttypecmb.SelectedValue, infotxt.Text.ToString, outwordtxt.Text.ToString, officecombo.SelectedValue, String.Empty.ToString, String.Empty.ToString, citycombo.SelectedValue, String.Empty.ToString, BRO.ReadBytes(CType(numBytesO, Integer)), 1))
                 PID.Text = GAtr.ID
-                BRO.Close()
-                FSO.Close()
                 End Using
                 End Using
                 InwardList.BindingSource1.DataSource = InwardList.InwardRegisterTableAdapter.GetData()
@@ -169,8 +167,6 @@ Public Class InwardOfficial
 
                 InwardList.InwardRegisterTableAdapter.Update(DateTimePicker1.Value.Date, inwordtxt.Text.ToString, postmediumcmb.SelectedValue, datepick.Value.Date, posttypecmb.SelectedValue, infotxt.Text.ToString, outwordtxt.Text.ToString, officecombo.SelectedValue, String.Empty.ToString, String.Empty.ToString, citycombo.SelectedValue, String.Empty.ToString, BRO.ReadBytes(CType(numBytesO, Integer)), 1, GAtr.ID, GAtr.ID)
 
-                BRO.Close()
-                FSO.Close()
                 End Using
                 End Using
                 InwardList.BindingSource1.DataSource = InwardList.InwardRegisterTableAdapter.GetData()

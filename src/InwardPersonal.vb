@@ -160,8 +160,6 @@ Public Class InwardPersonal
             GAtr.ID = Convert.ToInt32(InwardList.InwardRegisterTableAdapter.Insertpersonal(DateTimePicker1.Value.Date, inwordtxt.Text.ToString, CType(postmediumcmb.SelectedValue, Nullable(Of Integer)), datepick.Value.Date, CType(posttypecmb.SelectedValue, Nullable(Of Integer)), infotxt.Text.ToString, String.Empty.ToString, pnaemtxt.Text.ToString, paddresstxt.Text.ToString, CType(citycombo.SelectedValue, Integer), phonetxt.Text.ToString, Br.ReadBytes(CType(FSize, Integer)), 2))
             PID.Text = CType(GAtr.ID, String)
 
-            Br.Close()
-            Fstream.Close()
             End Using
             End Using
 
@@ -180,8 +178,6 @@ Public Class InwardPersonal
 
             InwardList.InwardRegisterTableAdapter.UpdateQuery(DateTimePicker1.Value.Date, inwordtxt.Text.ToString, CType(postmediumcmb.SelectedValue, Nullable(Of Integer)), datepick.Value.Date, CType(posttypecmb.SelectedValue, Nullable(Of Integer)), infotxt.Text.ToString, String.Empty.ToString, pnaemtxt.Text.ToString, paddresstxt.Text.ToString, CType(citycombo.SelectedValue, Integer), phonetxt.Text.ToString, Br.ReadBytes(CType(FSize, Integer)), 2, CType(GAtr.ID, Integer), CType(GAtr.ID, Integer))
 
-            Br.Close()
-            Fstream.Close()
             End Using
             End Using
 

@@ -190,8 +190,6 @@ Public Class OutwardOfficial
 
                 GAtr.ID = Convert.ToInt32(OutwardList.OutwardRegisterTableAdapter.InsertQuery(DateTimePicker1.Value.Date, outwordtxt.Text.ToString, postmediumcmb.SelectedValue, datepick.Value.Date, docnotxt.Text.ToString, posttypecmb.SelectedValue, infotxt.Text.ToString, officecombo.SelectedValue, String.Empty.ToString, String.Empty.ToString, citycombo.SelectedValue, String.Empty.ToString, br1.ReadBytes(CInt(fileSize)), 1))
                 PID.Text = GAtr.ID
-                br1.Close()
-                fileStream.Close()
                 End Using
                 End Using
 
@@ -207,8 +205,6 @@ Public Class OutwardOfficial
                 Using br1 As System.IO.BinaryReader = New System.IO.BinaryReader(fileStream)
 
                 OutwardList.OutwardRegisterTableAdapter.Update(DateTimePicker1.Value.Date, outwordtxt.Text.ToString, postmediumcmb.SelectedValue, datepick.Value.Date, docnotxt.Text.ToString, posttypecmb.SelectedValue, infotxt.Text.ToString, officecombo.SelectedValue, String.Empty.ToString, String.Empty.ToString, citycombo.SelectedValue, String.Empty.ToString, br1.ReadBytes(CInt(fileSize)), 1, GAtr.ID, GAtr.ID)
-                br1.Close()
-                fileStream.Close()
                 End Using
                 End Using
 

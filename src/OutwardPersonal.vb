@@ -172,8 +172,6 @@ Public Class OutwardPersonal
             ' GAtr.ID now holds the new key. FrmStatus is set to 1 below, so a later Save
             ' updates this record instead of inserting another.
             Me.PID.Text = GAtr.ID
-            _BinaryReader.Close()
-            _FileStream.Close()
             End Using
             ' Rebinding reloads the register so the list form shows the change.
             OutwardList.BindingSource1.DataSource = OutwardList.OutwardRegisterTableAdapter.GetData
@@ -200,8 +198,6 @@ Public Class OutwardPersonal
             OutwardList.OutwardRegisterTableAdapter.UpdateQuery(Me.DateTimePicker1.Value.Date, Me.Outwordtxt.Text.ToString, Me.postmediumcmb.SelectedValue, Me.datepick.Value.Date, Me.docnotxt.Text.ToString, Me.posttypecmb.SelectedValue, Me.infotxt.Text.ToString, Me.pnaemtxt.Text.ToString, Me.paddresstxt.Text.ToString, CType(Me.citycombo.SelectedValue, Integer), Me.phonetxt.Text.ToString, _BinaryReader.ReadBytes(_NumBytes), 2, CType(GAtr.ID, Integer), CType(GAtr.ID, Integer))
 
 
-            _BinaryReader.Close()
-            _FileStream.Close()
             End Using
             OutwardList.BindingSource1.DataSource = OutwardList.OutwardRegisterTableAdapter.GetData
             GAtr.GID = 1

@@ -213,7 +213,6 @@ Public Class Parent
                 ' href="index.aspx?d=7&menu=12".
                 pnlHtml += AddItem(rst.Item("ImgFile"), rst.Item("Title"), rst.Item(0))
             End While
-            rst.Close()
             End Using
 
             pnlHtml += "<div class=""clear""></div>"
